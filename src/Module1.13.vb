@@ -25,11 +25,6 @@ Partial Module Module1
         GetTasks = 5
     End Enum
 
-    Public Structure MessageIDs
-        Dim EntryID As String
-        Dim StoreID As String
-    End Structure
-
     Public Structure OutlookItemAttributes
         Dim EntryID As String
         Dim StoreID As String
@@ -337,7 +332,7 @@ Partial Module Module1
     ''' due-activities timer is turned off while the message is handled and turned back on at the
     ''' end.
     ''' </summary>
-    Private Sub RDO_Session_OnNewMail(ByVal EntryID As String)
+    Private Sub RDO_Session_OnNewMail(ByVal EntryID As String) Handles RDO_Session.OnNewMail
         Dim objItem As Outlook.MailItem
         Dim TheForm As AddinModule
         Dim objNamespace As Outlook._NameSpace
@@ -358,7 +353,7 @@ Partial Module Module1
 170:            If objItem.Subject = "Registration Codes for WebMail2Contact" And objItem.Body.IndexOf("Registration Code:") > 0 Then
                     Dim RegistrationCode As String, eMail As String, FName As String
 
-180:
+180:                sBody = objItem.Body
 
 190:                FName = GetEmailAttrib("Name:", "EOL", "", False, True)
 

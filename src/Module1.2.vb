@@ -17,7 +17,7 @@ Partial Module Module1
         Dim objDA As OleDb.OleDbDataAdapter
         Dim strConnString As String
         Dim strSQL As String
-        ' The folder is BaseDirectory cut at its last backslash. For example, "C:\AddIn\" becomes
+        ' The folder is BaseDirectory cut at its last backslash (or slash). For example, "C:\AddIn\" becomes
         ' "C:\AddIn", and appending gives "C:\AddIn\WebMailToContact.mdb". The connection below
         ' comes from the settings string, not from this path.
         Dim directorypath As String
@@ -31,7 +31,7 @@ Partial Module Module1
 40:
 50:
 60:         directorypath = System.AppDomain.CurrentDomain.BaseDirectory
-70:         directorypath = directorypath.Substring(0, directorypath.LastIndexOf("\"))
+70:         directorypath = directorypath.Substring(0, directorypath.LastIndexOfAny("\/".ToCharArray))
 80:         directorypath = directorypath + "\WebMailToContact.mdb"
 90:         If Dir(directorypath) = "" Then
                 directorypath = "C:\Program Files\Velvora Enterprises\WebMail2Contact\WebMailToContact.mdb"
@@ -301,7 +301,7 @@ Partial Module Module1
 50:
 60:
 70:         directorypath = System.AppDomain.CurrentDomain.BaseDirectory
-80:         directorypath = directorypath.Substring(0, directorypath.LastIndexOf("\"))
+80:         directorypath = directorypath.Substring(0, directorypath.LastIndexOfAny("\/".ToCharArray))
 90:         directorypath = directorypath + "\WebMailToContact.mdb"
 100:        strConnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & directorypath
 110:        strSQL = "Select ProfileName from FieldMappings"
@@ -356,7 +356,7 @@ Partial Module Module1
 30:         If Not DebugMode Then Exit Sub
 40:
 50:         directorypath = System.AppDomain.CurrentDomain.BaseDirectory
-60:         directorypath = directorypath.Substring(0, directorypath.LastIndexOf("\"))
+60:         directorypath = directorypath.Substring(0, directorypath.LastIndexOfAny("\/".ToCharArray))
 70:         If (Dir(directorypath & "\WebMail2Contact.dll") = "") Then
 80:             directorypath = "C:\Program Files\Velvora Enterprises\WebMail2Contact\WebMail2Contact.Log"
 90:

@@ -71,10 +71,6 @@ Partial Module Module1
     '############ ARRAYS ##################
     '######################################
 
-    Public Structure OutlookItemAttributes
-        Dim Name As String
-        Dim Value As String
-    End Structure
     Public ContactFolders() As OutlookItemAttributes
     Public DuplicateContacts() As OutlookItemAttributes
     '##############MAIN PROFILES ARRAY######################

@@ -4,6 +4,113 @@ Option Explicit On
 Partial Public Class WebMail2ContactDataSet
     Inherits Global.System.Data.DataSet
     
+    Private tableFieldMappings As FieldMappingsDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property FieldMappings() As FieldMappingsDataTable
+        Get
+            Return Me.tableFieldMappings
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As WebMail2ContactDataSet = CType(MyBase.Clone,WebMail2ContactDataSet)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Sub InitVars()
+        Me.tableFieldMappings = CType(MyBase.Tables("FieldMappings"),FieldMappingsDataTable)
+        If (Not (Me.tableFieldMappings) Is Nothing) Then
+            Me.tableFieldMappings.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "WebMail2ContactDataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/WebMail2ContactDataSet.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableFieldMappings = New FieldMappingsDataTable()
+        MyBase.Tables.Add(Me.tableFieldMappings)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeFieldMappings() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub FieldMappingsRowChangeEventHandler(ByVal sender As Object, ByVal e As FieldMappingsRowChangeEvent)
+    
     Partial Public Class FieldMappingsDataTable
         Inherits Global.System.Data.TypedTableBase(Of FieldMappingsRow)
         
@@ -207,6 +314,837 @@ Partial Public Class WebMail2ContactDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FieldMappings"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProfileNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProfileName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SubjectColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubject
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SubjectAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubjectAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ToEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ToEmailAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToEmailAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ToEmailNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToEmailName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ToEmailNameAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToEmailNameAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FromEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FromEmailAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromEmailAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FromEmailNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromEmailName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FromEmailNameAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromEmailNameAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FilterBodyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFilterBody
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FilterBodyAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFilterBodyAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ContactFolderNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactFolderName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ContactFolderEntryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactFolderEntryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ContactFolderStoreIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactFolderStoreID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eMailFolderNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneMailFolderName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eMailFolderEntryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneMailFolderEntryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eMailFolderStoreIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneMailFolderStoreID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eMailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneMail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eMailAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneMailAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Address1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Address1AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress1Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Address2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Address2AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress2Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CityAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCityAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StateAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZipAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZipAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PhoneAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhoneAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentsAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCommentsAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldName0Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldName0
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap1AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap1Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap2AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap2Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap3AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap3Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap4AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap4Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap5AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap5Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap6AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap6Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap7AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap7Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap8AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap8Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap9AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap9Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap0Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap0
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap0AttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap0Attrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UseSenderEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUseSenderEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eMailAttribEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneMailAttribEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Address1EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress1EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Address2EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress2EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CityEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCityEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StateEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZipEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZipEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PhoneEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhoneEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentsEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCommentsEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap1EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap1EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap2EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap2EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap3EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap3EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap4EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap4EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap5EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap5EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap6EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap6EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap7EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap7EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap8EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap8EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap9EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap9EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserFieldOutlookMap0EOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserFieldOutlookMap0EOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SubjectMappedToColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubjectMappedTo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LNameAttribColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLNameAttrib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LNameEOSTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLNameEOSText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SplitNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSplitName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SMSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSMS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NoticeEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNoticeEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AttachVCardColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAttachVCard
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ActiveProfileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActiveProfile
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AddressTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddressType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MessageClassColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMessageClass
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As FieldMappingsRow
+            Get
+                Return CType(Me.Rows(index),FieldMappingsRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event FieldMappingsRowChanging As FieldMappingsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event FieldMappingsRowChanged As FieldMappingsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event FieldMappingsRowDeleting As FieldMappingsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event FieldMappingsRowDeleted As FieldMappingsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function AddFieldMappingsRow(ByVal ProfileName As String, ByVal Subject As String, ByVal SubjectAttrib As String, ByVal ToEmail As String, ByVal ToEmailAttrib As String, ByVal ToEmailName As String, ByVal ToEmailNameAttrib As String, ByVal FromEmail As String, ByVal FromEmailAttrib As String, ByVal FromEmailName As String, ByVal FromEmailNameAttrib As String, ByVal FilterBody As String, ByVal FilterBodyAttrib As String, ByVal ContactFolderName As String, ByVal ContactFolderEntryID As String, ByVal ContactFolderStoreID As String, ByVal eMailFolderName As String, ByVal eMailFolderEntryID As String, ByVal eMailFolderStoreID As String, ByVal Name As String, ByVal NameAttrib As String, ByVal eMail As String, ByVal eMailAttrib As String, ByVal Address1 As String, ByVal Address1Attrib As String, ByVal Address2 As String, ByVal Address2Attrib As String, ByVal City As String, ByVal CityAttrib As String, ByVal State As String, ByVal StateAttrib As String, ByVal Zip As String, ByVal ZipAttrib As String, ByVal Phone As String, ByVal PhoneAttrib As String, ByVal Comments As String, ByVal CommentsAttrib As String, ByVal UserFieldName1 As String, ByVal UserFieldName2 As String, ByVal UserFieldName3 As String, ByVal UserFieldName4 As String, ByVal UserFieldName5 As String, ByVal UserFieldName6 As String, ByVal UserFieldName7 As String, ByVal UserFieldName8 As String, ByVal UserFieldName9 As String, ByVal UserFieldName0 As String, ByVal UserFieldOutlookMap1 As String, ByVal UserFieldOutlookMap1Attrib As String, ByVal UserFieldOutlookMap2 As String, ByVal UserFieldOutlookMap2Attrib As String, ByVal UserFieldOutlookMap3 As String, ByVal UserFieldOutlookMap3Attrib As String, ByVal UserFieldOutlookMap4 As String, ByVal UserFieldOutlookMap4Attrib As String, ByVal UserFieldOutlookMap5 As String, ByVal UserFieldOutlookMap5Attrib As String, ByVal UserFieldOutlookMap6 As String, ByVal UserFieldOutlookMap6Attrib As String, ByVal UserFieldOutlookMap7 As String, ByVal UserFieldOutlookMap7Attrib As String, ByVal UserFieldOutlookMap8 As String, ByVal UserFieldOutlookMap8Attrib As String, ByVal UserFieldOutlookMap9 As String, ByVal UserFieldOutlookMap9Attrib As String, ByVal UserFieldOutlookMap0 As String, ByVal UserFieldOutlookMap0Attrib As String, ByVal UseSenderEmail As Boolean, ByVal NameEOSText As String, ByVal eMailAttribEOSText As String, ByVal Address1EOSText As String, ByVal Address2EOSText As String, ByVal CityEOSText As String, ByVal StateEOSText As String, ByVal ZipEOSText As String, ByVal PhoneEOSText As String, ByVal CommentsEOSText As String, ByVal UserFieldOutlookMap1EOSText As String, ByVal UserFieldOutlookMap2EOSText As String, ByVal UserFieldOutlookMap3EOSText As String, ByVal UserFieldOutlookMap4EOSText As String, ByVal UserFieldOutlookMap5EOSText As String, ByVal UserFieldOutlookMap6EOSText As String, ByVal UserFieldOutlookMap7EOSText As String, ByVal UserFieldOutlookMap8EOSText As String, ByVal UserFieldOutlookMap9EOSText As String, ByVal UserFieldOutlookMap0EOSText As String, ByVal SubjectMappedTo As String, ByVal LName As String, ByVal LNameAttrib As String, ByVal LNameEOSText As String, ByVal SplitName As Boolean, ByVal Category As String, ByVal SMS As Boolean, ByVal NoticeEmail As String, ByVal AttachVCard As Boolean, ByVal ActiveProfile As Boolean, ByVal AddressType As String, ByVal MessageClass As String) As FieldMappingsRow
             Dim rowFieldMappingsRow As FieldMappingsRow = CType(Me.NewRow,FieldMappingsRow)
             Dim columnValuesArray() As Object = New Object() {ProfileName, Subject, SubjectAttrib, ToEmail, ToEmailAttrib, ToEmailName, ToEmailNameAttrib, FromEmail, FromEmailAttrib, FromEmailName, FromEmailNameAttrib, FilterBody, FilterBodyAttrib, ContactFolderName, ContactFolderEntryID, ContactFolderStoreID, eMailFolderName, eMailFolderEntryID, eMailFolderStoreID, Name, NameAttrib, eMail, eMailAttrib, Address1, Address1Attrib, Address2, Address2Attrib, City, CityAttrib, State, StateAttrib, Zip, ZipAttrib, Phone, PhoneAttrib, Comments, CommentsAttrib, UserFieldName1, UserFieldName2, UserFieldName3, UserFieldName4, UserFieldName5, UserFieldName6, UserFieldName7, UserFieldName8, UserFieldName9, UserFieldName0, UserFieldOutlookMap1, UserFieldOutlookMap1Attrib, UserFieldOutlookMap2, UserFieldOutlookMap2Attrib, UserFieldOutlookMap3, UserFieldOutlookMap3Attrib, UserFieldOutlookMap4, UserFieldOutlookMap4Attrib, UserFieldOutlookMap5, UserFieldOutlookMap5Attrib, UserFieldOutlookMap6, UserFieldOutlookMap6Attrib, UserFieldOutlookMap7, UserFieldOutlookMap7Attrib, UserFieldOutlookMap8, UserFieldOutlookMap8Attrib, UserFieldOutlookMap9, UserFieldOutlookMap9Attrib, UserFieldOutlookMap0, UserFieldOutlookMap0Attrib, UseSenderEmail, NameEOSText, eMailAttribEOSText, Address1EOSText, Address2EOSText, CityEOSText, StateEOSText, ZipEOSText, PhoneEOSText, CommentsEOSText, UserFieldOutlookMap1EOSText, UserFieldOutlookMap2EOSText, UserFieldOutlookMap3EOSText, UserFieldOutlookMap4EOSText, UserFieldOutlookMap5EOSText, UserFieldOutlookMap6EOSText, UserFieldOutlookMap7EOSText, UserFieldOutlookMap8EOSText, UserFieldOutlookMap9EOSText, UserFieldOutlookMap0EOSText, SubjectMappedTo, LName, LNameAttrib, LNameEOSText, SplitName, Category, SMS, NoticeEmail, AttachVCard, ActiveProfile, AddressType, MessageClass}
@@ -341,4 +1279,39 @@ Partial Public Class WebMail2ContactDataSet
         
     End Class
     
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class FieldMappingsRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As FieldMappingsRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As FieldMappingsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As FieldMappingsRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 End Class

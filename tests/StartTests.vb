@@ -1,0 +1,63 @@
+Public Class StartTests
+    Private ReadOnly Data As New Sandbox
+
+    Private Const SettingsKey As String = "Software\BribeMex\WebMail2Contact\Settings"
+
+    <Fact>
+    Public Sub StartUpReadsSettingsProfilesAndFolders()
+        Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, Subject, ActiveProfile) values ('Leads', 'Contact form', 1)")
+        Registry.CurrentUser.CreateSubKey(SettingsKey).DeleteValue("DebugMode", False)
+
+        Dim AddIn As New AddinModule
+        AddIn.Connect(New Outlook.Application(Data.Store))
+
+        Assert.Same(AddIn.OutlookApp, gOutlook)
+        Assert.Equal("0", Registry.CurrentUser.OpenSubKey(SettingsKey).GetValue("DebugMode"))
+        Assert.Equal({"Leads"}, ProfileName)
+        Assert.Contains("Contacts", ContactFolders.Select(Function(f) f.Name))
+    End Sub
+
+    <Fact>
+    Public Sub LoadVarsFillsTheArraysFromEachRow()
+        Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, Subject, NameAttrib, UseSenderEmail, ActiveProfile, AddressType) values ('Leads', 'Contact form', 'EOL', 1, 0, 'H');" &
+                    "insert into FieldMappings (ProfileName, ActiveProfile) values ('Other', 1)")
+
+        LoadVars()
+
+        Assert.Equal({"Leads", "Other"}, ProfileName)
+        Assert.Equal("Contact form", Subject(0))
+        Assert.Equal("EOL", NameAttrib(0))
+        Assert.True(UseSenderEmail(0))
+        Assert.Equal({False, True}, ActiveProfile)
+        ' A missing address type reads as business.
+        Assert.Equal({"H", "B"}, AddressType)
+    End Sub
+
+    <Fact>
+    Public Sub CloneRecordCopiesAProfileUnderTheNewName()
+        Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, Subject, NameAttrib, SplitName, ActiveProfile) values ('Leads', 'Contact form', 'EOL', 1, 1)")
+
+        CloneRecord("Leads copy", "Leads")
+
+        Assert.Equal("Leads|Contact form|EOL|1" & vbLf & "Leads copy|Contact form|EOL|1",
+                     Data.Sqlite("WebMailToContact", "select ProfileName, Subject, NameAttrib, SplitName from FieldMappings order by ProfileName"))
+    End Sub
+
+    <Fact>
+    Public Sub FixDatabaseUpgradesAnOldTableOneStepPerCall()
+        Dim added = {"LName", "LNameAttrib", "LNameEOSText", "SplitName", "Category", "SMS", "ActiveProfile", "AttachVCard", "NoticeEmail", "AddressType", "MessageClass"}
+        Data.Sqlite("WebMailToContact", String.Join(";", added.Select(Function(c) "alter table FieldMappings drop column " & c)) &
+                    ";insert into FieldMappings (ProfileName) values ('Old')")
+        Dim columns = Function() CInt(Data.Sqlite("WebMailToContact", "select count(*) from pragma_table_info('FieldMappings')"))
+        Assert.Equal(88, columns())
+
+        FixDatabase()
+        Assert.Equal(92, columns())
+        FixDatabase()
+        Assert.Equal(99, columns())
+        FixDatabase()
+        Assert.Equal(99, columns())
+        ' The profiles that were there before are switched on.
+        Assert.Equal("1", Data.Sqlite("WebMailToContact", "select ActiveProfile from FieldMappings"))
+    End Sub
+End Class
