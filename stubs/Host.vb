@@ -14,7 +14,7 @@ Namespace OutlookHost
         Private ReadOnly Pane As New Panel With {.Dock = DockStyle.Right, .Width = 320}
         Private ReadOnly Bar As New ToolStrip With {.Dock = DockStyle.Top}
         Private WithEvents Clock As New Timer With {.Interval = 1000}
-        Private Shown As String = ""
+        Private ShownIDs As String = ""
 
         <STAThread>
         Public Shared Sub Main(ByVal args As String())
@@ -69,7 +69,7 @@ Namespace OutlookHost
         End Function
 
         Private Sub Tree_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles Tree.AfterSelect
-            Shown = ""
+            ShownIDs = ""
             ShowItems()
         End Sub
 
@@ -82,8 +82,8 @@ Namespace OutlookHost
                 items.Add(item)
             Next
             Dim now As String = String.Join("|", items.Select(Function(i) CStr(i.EntryID)))
-            If now = Shown Then Exit Sub
-            Shown = now
+            If now = ShownIDs Then Exit Sub
+            ShownIDs = now
             List.Items.Clear()
             For Each item As Object In items
                 Dim who As String = If(item.Class = 43, item.SenderName, If(item.Class = 40, item.FullName, ""))

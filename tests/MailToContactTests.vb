@@ -66,4 +66,80 @@ Public Class MailToContactTests
         Assert.Equal("Newsletter", Inbox.Items(1).Subject)
         Assert.Equal(-1, UBound(QueueOfEmailsToProcess))
     End Sub
+
+    Private Function Delivered() As Object
+        App.DeliverIncoming()
+        Return Inbox.Items(Inbox.Items.Count)
+    End Function
+
+    <Fact>
+    Public Sub AMatchingMailWithoutTheNameMakesNoContact()
+        Deliver("Contact form from the site", "Email: jane@example.com")
+
+        Assert.False(ProcessIt(Delivered(), False, "", True))
+
+        Assert.Equal(0, Leads.Items.Count)
+        Assert.Equal(1, Inbox.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub NoticesGoOutAndADuplicateIsLinked()
+        Dim settings = Registry.CurrentUser.CreateSubKey(SettingsKey)
+        settings.SetValue("SMSSend", 1) : settings.SetValue("SMSEMAddress", "5551234@sms.example.com")
+        settings.SetValue("EMNotice", 1) : settings.SetValue("EMNoticeAddress", "boss@example.com") : settings.SetValue("EMNoticeVcard", "1")
+        GetRegData()
+        Dim earlier As Outlook.ContactItem = App.Session.GetDefaultFolder(Outlook.OlDefaultFolders.olFolderContacts).Items.Add("IPM.Contact")
+        earlier.FullName = "Jane Earlier" : earlier.Email1Address = "jane@example.com" : earlier.Save()
+        GetContactFolders()
+        LinkDupesFlag = "1"
+        DeliverLead("Jane Doe", "jane@example.com")
+
+        Try
+            Assert.True(ProcessIt(Delivered(), False, "", True))
+        Finally
+            LinkDupesFlag = "0"
+        End Try
+
+        Dim contact = Contacts().Single()
+        Assert.Equal(1, contact.Attachments.Count)
+        Dim sent = SentItems.Items.Cast(Of Outlook.MailItem).ToList()
+        Dim sms = sent.Single(Function(m) m.To = "5551234@sms.example.com")
+        Assert.Equal("New Lead from: Leads", sms.Subject)
+        Assert.StartsWith("This lead is a possible Duplicate lead", sms.Body)
+        Assert.Contains("Name: Jane Doe", sms.Body)
+        Dim notice = sent.Single(Function(m) m.To = "boss@example.com")
+        Assert.Contains("Email: jane@example.com", notice.Body)
+        Assert.Contains("Comments: Please call me--", notice.Body)
+        Assert.Equal(1, notice.Links.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheToolbarButtonProcessesTheSelectionAndLeavesTheQueue()
+        Dim AddIn As New AddinModule
+        AddIn.Connect(App)
+        DeliverLead("Jane Doe", "jane@example.com")
+        Dim mail = Delivered()
+        QueueOfEmailsToProcess = {New MessageIDs With {.EntryID = "queued", .StoreID = "store"}}
+        App.ActiveExplorer().SetSelection({mail})
+
+        AddIn.btnProcessSelected.PerformClick()
+
+        Assert.Equal("Jane Doe", Contacts().Single().FullName)
+        Assert.Equal("queued", QueueOfEmailsToProcess.Single().EntryID)
+        QueueOfEmailsToProcess = {}
+    End Sub
+
+    <Fact>
+    Public Sub AWrongRegistrationCodeIsReportedWithThatMailsNameAndAddress()
+        Dim AddIn As New AddinModule
+        AddIn.Connect(App)
+        sBody = "Name: Jane Doe" & vbCrLf & "eMail: jane@example.com"
+        Deliver("Registration Codes for WebMail2Contact", "Name: Joe Smith", "eMail: joe@example.com", "WebMail To Contact Registration Code:: WRONG-CODE")
+
+        App.DeliverIncoming()
+
+        Dim failed As Outlook.MailItem = SentItems.Items.Cast(Of Outlook.MailItem).Single()
+        Assert.Equal("Failed Registration", failed.Subject)
+        Assert.Equal("FName:Joe Smith, Email: joe@example.com, Reg Code: WRONG-CODE", failed.Body.Trim())
+    End Sub
 End Class
