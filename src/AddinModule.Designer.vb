@@ -14,6 +14,7 @@ Partial Class AddinModule
         Me.AdxOlExplorerCommandBar1 = New AddinExpress.OL.ADXOlExplorerCommandBar(Me.components)
         Me.btnProcessSelected = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
         Me.btnDupeContacts = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
+        Me.btnPendingEmails = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
         '
         'tmrCheckForDueActs
         '
@@ -36,6 +37,7 @@ Partial Class AddinModule
         Me.AdxOlExplorerCommandBar1.CommandBarName = "WebMail2Contact"
         Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnProcessSelected)
         Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnDupeContacts)
+        Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnPendingEmails)
         Me.CommandBars.Add(Me.AdxOlExplorerCommandBar1)
         '
         'btnProcessSelected
@@ -45,6 +47,10 @@ Partial Class AddinModule
         'btnDupeContacts
         '
         Me.btnDupeContacts.Caption = "Duplicate Contacts"
+        '
+        'btnPendingEmails
+        '
+        Me.btnPendingEmails.Caption = "Pending eMails"
 
     End Sub
     Friend WithEvents tmrCheckForDueActs As System.Windows.Forms.Timer
@@ -54,5 +60,6 @@ Partial Class AddinModule
     Friend WithEvents AdxOlExplorerCommandBar1 As AddinExpress.OL.ADXOlExplorerCommandBar
     Friend WithEvents btnProcessSelected As AddinExpress.MSO.ADXCommandBarButton
     Friend WithEvents btnDupeContacts As AddinExpress.MSO.ADXCommandBarButton
+    Friend WithEvents btnPendingEmails As AddinExpress.MSO.ADXCommandBarButton
 
 End Class

@@ -87,4 +87,9 @@ Public Class AddinModule
         DupeForm.Show()
     End Sub
 
+    Private Sub btnPendingEmails_Click(ByVal sender As Object) Handles btnPendingEmails.Click
+        Dim Pending As New PendingEmails
+        Pending.ShowDialog()
+    End Sub
+
 End Class

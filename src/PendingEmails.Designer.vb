@@ -301,7 +301,6 @@ Partial Class PendingEmails
         '
         'TableAdapterManager
         '
-        Me.TableAdapterManager.ActivityDefinitionsTableAdapter = Nothing
         Me.TableAdapterManager.AppliedActivitiesTableAdapter = Me.AppliedActivitiesTableAdapter
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.UpdateOrder = WebMail2Contact.WebMailToContact_CampaignsDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete

@@ -101,7 +101,8 @@ Public Class PendingEmails
 50:         frm.txtFirstName.Text = AppliedActivitiesDataGridView.SelectedRows(0).Cells("FName").Value
 60:         frm.txtLastName.Text = AppliedActivitiesDataGridView.SelectedRows(0).Cells("LName").Value
 70:         frm.txtEmailAddress.Text = AppliedActivitiesDataGridView.SelectedRows(0).Cells("email").Value
-80:         frm.dtpDate.Text = AppliedActivitiesDataGridView.SelectedRows(0).Cells("DueStartDateCol").Value
+            ' Value takes the date itself: Text is read in the picker's short format, which a date with a time does not fit.
+80:         frm.dtpDate.Value = AppliedActivitiesDataGridView.SelectedRows(0).Cells("DueStartDateCol").Value
 90:         frm.cboStatus.SelectedItem = AppliedActivitiesDataGridView.SelectedRows(0).Cells("statusCol").Value
 100:        frm.ckPrompt.Checked = AppliedActivitiesDataGridView.SelectedRows(0).Cells("SendEmImmed").Value
 110:        frm.ShowDialog()
@@ -109,7 +110,8 @@ Public Class PendingEmails
 130:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("FName").Value = frm.txtFirstName.Text
 140:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("LName").Value = frm.txtLastName.Text
 150:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("email").Value = frm.txtEmailAddress.Text
-160:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("DueStartDateCol").Value = frm.dtpDate.Text
+            ' Value, as at line 80: the chosen day at the row's time of day, so a row is not moved to midnight.
+160:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("DueStartDateCol").Value = frm.dtpDate.Value
 170:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("statusCol").Value = frm.cboStatus.SelectedItem
 180:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("SendEmImmed").Value = frm.ckPrompt.Checked
 190:        frm.Close()

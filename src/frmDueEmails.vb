@@ -260,11 +260,12 @@ Public Class frmDueEmails
 
 
     Public Sub SetDgAtts()
-        ' Index 1 is "5 Minutes", the default snooze choice. This also runs on every repaint.
+        ' Index 1 is "5 Minutes", the default snooze choice. This also runs each time the form is shown.
         Me.cboSnooze.SelectedIndex = 1
     End Sub
 
-    Private Sub frmDueEmails_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Call SetDgAtts()
+    ' On showing, not on every repaint, so a snooze choice survives a window passing over the form.
+    Private Sub frmDueEmails_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then SetDgAtts()
     End Sub
 End Class

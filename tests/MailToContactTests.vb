@@ -50,7 +50,7 @@ Public Class MailToContactTests
         App.DeliverIncoming()
         Dim until = Now.AddSeconds(20)
         Do While Processed.Items.Count < 2 AndAlso Now < until
-            Windows.Forms.Application.DoEvents()
+            Application.DoEvents()
             Threading.Thread.Sleep(50)
         Loop
 
