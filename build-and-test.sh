@@ -4,6 +4,8 @@ set -uo pipefail
 cd "$(dirname "$0")"
 dotnet build tests/WebMail2Contact.Tests.vbproj -nologo -v q || exit 1
 export MONO_IOMAP=all
+# The tests' registry settings go to a registry of their own, not the user's.
+export MONO_REGISTRY_PATH=$(mktemp -d)
 results=tests/bin/Debug/net48/results.xml
 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
   tests/bin/Debug/net48/WebMail2Contact.Tests.dll -noshadow -parallel none -xml "$results"

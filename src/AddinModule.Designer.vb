@@ -12,6 +12,7 @@ Partial Class AddinModule
         Me.AdxOlFormsManager1 = New AddinExpress.OL.ADXOlFormsManager(Me.components)
         Me.AdxOlFormsCollectionItem1 = New AddinExpress.OL.ADXOlFormsCollectionItem(Me.components)
         Me.AdxOlExplorerCommandBar1 = New AddinExpress.OL.ADXOlExplorerCommandBar(Me.components)
+        Me.btnConfigure = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
         Me.btnProcessSelected = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
         Me.btnDupeContacts = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
         Me.btnPendingEmails = New AddinExpress.MSO.ADXCommandBarButton(Me.components)
@@ -35,10 +36,15 @@ Partial Class AddinModule
         'AdxOlExplorerCommandBar1
         '
         Me.AdxOlExplorerCommandBar1.CommandBarName = "WebMail2Contact"
+        Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnConfigure)
         Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnProcessSelected)
         Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnDupeContacts)
         Me.AdxOlExplorerCommandBar1.Controls.Add(Me.btnPendingEmails)
         Me.CommandBars.Add(Me.AdxOlExplorerCommandBar1)
+        '
+        'btnConfigure
+        '
+        Me.btnConfigure.Caption = "WebMail2Contact Setup"
         '
         'btnProcessSelected
         '
@@ -58,6 +64,7 @@ Partial Class AddinModule
     Friend WithEvents AdxOlFormsManager1 As AddinExpress.OL.ADXOlFormsManager
     Friend WithEvents AdxOlFormsCollectionItem1 As AddinExpress.OL.ADXOlFormsCollectionItem
     Friend WithEvents AdxOlExplorerCommandBar1 As AddinExpress.OL.ADXOlExplorerCommandBar
+    Friend WithEvents btnConfigure As AddinExpress.MSO.ADXCommandBarButton
     Friend WithEvents btnProcessSelected As AddinExpress.MSO.ADXCommandBarButton
     Friend WithEvents btnDupeContacts As AddinExpress.MSO.ADXCommandBarButton
     Friend WithEvents btnPendingEmails As AddinExpress.MSO.ADXCommandBarButton

@@ -73,6 +73,11 @@ Public Class AddinModule
         SendNextDueEmail()
     End Sub
 
+    Private Sub btnConfigure_Click(ByVal sender As Object) Handles btnConfigure.Click
+        Dim Config As New fmConfig
+        Config.Show()
+    End Sub
+
     ''' <summary>
     ''' Runs the mails selected in the explorer through the profiles; the queue is left alone.
     ''' </summary>

@@ -188,7 +188,7 @@ Partial Module Module1
 590:                            myappt.ReminderSet = False
 600:
                             End If
-610:                        myappt.Links.Add(oContact)
+610:                        myappt.Links.Add(oSafeContact)
 620:                        myappt.Save()
 630:                        myappt = Nothing
 640:                        System.GC.Collect()
@@ -210,7 +210,7 @@ Partial Module Module1
 760:                            mytask.ReminderSet = False
 770:
                             End If
-780:                        mytask.Links.Add(oContact)
+780:                        mytask.Links.Add(oSafeContact)
 790:                        mytask.Save()
 800:                        mytask = Nothing
 810:                        System.GC.Collect()
@@ -346,7 +346,7 @@ Partial Module Module1
 270:            oSafeMail.HTMLBody = Template.HTML.Replace("[First Name]", oReader("FName")).Replace("[Last Name]", oReader("LName")).Replace("[Email]", oReader("Email"))
 280:            oSafeMail.To = oReader("email")
 290:            SendNextDueEmail = "Sent " & oReader("emailsubject") & " to " & oReader("email")
-300:            oSafeMail.Display()
+300:            oSafeMail.Send()
 310:            oReader.Close()
 320:            oCommand.Cancel()
 330:            oConnect.Close()

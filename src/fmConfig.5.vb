@@ -430,7 +430,80 @@ Partial Public Class fmConfig
             WriteLogFile(String.Concat(ErrString), True)
 6:      End Try
     End Sub
+
+    'If user has entered a text in the UserFieldName8TextBox1 Text box and has NOT selected an attribute value for
+    ' this field then choose the first one for user in the combo box
+    Private Sub UserFieldName8TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserFieldName8TextBox1.Leave
+        Dim ex As Exception
+        Dim ErrString() As String
+1:      Try
+2:          WriteLogFile("Entered: WebMail2Contact.fmConfig.UserFieldName8TextBox1_Leave", True)
+3:          If UserFieldName8TextBox1.TextLength > 0 And UserFieldOutlookMap8AttribComboBox.SelectedIndex = -1 Then ' Nothing selected as yet
+                UserFieldOutlookMap8AttribComboBox.SelectedIndex = 0 ' So use the first one
+            End If
+4:      Catch ex
+5:          ErrString = {"Error Sub: ", System.Reflection.MethodInfo.GetCurrentMethod.Name, ", Message: ", ex.Message, ",  ERL: ", Err.Erl}
+            WriteLogFile(String.Concat(ErrString), True)
+6:      End Try
+    End Sub
+
+    'If user has entered a text in the UserFieldName9TextBox1 Text box and has NOT selected an attribute value for
+    ' this field then choose the first one for user in the combo box
+    Private Sub UserFieldName9TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserFieldName9TextBox1.Leave
+        Dim ex As Exception
+        Dim ErrString() As String
+1:      Try
+2:          WriteLogFile("Entered: WebMail2Contact.fmConfig.UserFieldName9TextBox1_Leave", True)
+3:          If UserFieldName9TextBox1.TextLength > 0 And UserFieldOutlookMap9AttribComboBox.SelectedIndex = -1 Then ' Nothing selected as yet
+                UserFieldOutlookMap9AttribComboBox.SelectedIndex = 0 ' So use the first one
+            End If
+4:      Catch ex
+5:          ErrString = {"Error Sub: ", System.Reflection.MethodInfo.GetCurrentMethod.Name, ", Message: ", ex.Message, ",  ERL: ", Err.Erl}
+            WriteLogFile(String.Concat(ErrString), True)
+6:      End Try
+    End Sub
 #End Region
 
 #End Region
+
+    'User has selected an attribute for one of the main fields: its end-text box shows only for
+    '"Specific Text", the End text heading while any of them shows.
+    Private Sub MainAttribComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NameAttribComboBox.SelectedIndexChanged, Address1AttribComboBox.SelectedIndexChanged, Address2AttribComboBox.SelectedIndexChanged, CityAttribComboBox.SelectedIndexChanged, StateAttribComboBox.SelectedIndexChanged, ZipAttribComboBox.SelectedIndexChanged, PhoneAttribComboBox.SelectedIndexChanged
+        Dim ex As Exception
+        Dim ErrString() As String
+1:      Try
+2:          WriteLogFile("Entered: WebMail2Contact.fmConfig.MainAttribComboBox_SelectedIndexChanged", True)
+3:          Me.Controls.Find(sender.Name.Replace("AttribComboBox", "EOSTextTextBox"), True)(0).Visible = (sender.Text = "Specific Text")
+4:          PDEOSText.Visible = OnePrimEOSTextVisible()
+5:      Catch ex
+6:          ErrString = {"Error Sub: ", System.Reflection.MethodInfo.GetCurrentMethod.Name, ", Message: ", ex.Message, ",  ERL: ", Err.Erl}
+            WriteLogFile(String.Concat(ErrString), True)
+7:      End Try
+    End Sub
+
+    'The same for the user fields 0 to 9 and their End text heading, ODEOSText.
+    Private Sub UserAttribComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserFieldOutlookMap0AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap1AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap2AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap3AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap4AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap5AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap6AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap7AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap8AttribComboBox.SelectedIndexChanged, UserFieldOutlookMap9AttribComboBox.SelectedIndexChanged
+        Dim ex As Exception
+        Dim ErrString() As String
+1:      Try
+2:          WriteLogFile("Entered: WebMail2Contact.fmConfig.UserAttribComboBox_SelectedIndexChanged", True)
+3:          Me.Controls.Find(sender.Name.Replace("AttribComboBox", "EOSTextTextBox"), True)(0).Visible = (sender.Text = "Specific Text")
+4:          ODEOSText.Visible = AnySpecificText(UserFieldOutlookMap0AttribComboBox, UserFieldOutlookMap1AttribComboBox, UserFieldOutlookMap2AttribComboBox, UserFieldOutlookMap3AttribComboBox, UserFieldOutlookMap4AttribComboBox, UserFieldOutlookMap5AttribComboBox, UserFieldOutlookMap6AttribComboBox, UserFieldOutlookMap7AttribComboBox, UserFieldOutlookMap8AttribComboBox, UserFieldOutlookMap9AttribComboBox)
+5:      Catch ex
+6:          ErrString = {"Error Sub: ", System.Reflection.MethodInfo.GetCurrentMethod.Name, ", Message: ", ex.Message, ",  ERL: ", Err.Erl}
+            WriteLogFile(String.Concat(ErrString), True)
+7:      End Try
+    End Sub
+
+    ''' <summary>
+    ''' True while a main field's attribute is "Specific Text", that is while one of their end-text
+    ''' boxes shows. Read from the combo boxes, since Visible reads False on a tab not shown.
+    ''' </summary>
+    Private Function OnePrimEOSTextVisible() As Boolean
+        Return AnySpecificText(NameAttribComboBox, Name2AttribComboBox, EMailAttribComboBox, Address1AttribComboBox, Address2AttribComboBox, CityAttribComboBox, StateAttribComboBox, ZipAttribComboBox, PhoneAttribComboBox, CommentsAttribComboBox)
+    End Function
+
+    Private Function AnySpecificText(ByVal ParamArray Boxes() As ComboBox) As Boolean
+        Return Boxes.Any(Function(Box) Box.Text = "Specific Text")
+    End Function
 End Class

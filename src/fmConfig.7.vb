@@ -18,7 +18,9 @@ Partial Public Class fmConfig
 
 3:
             ' Reloads the tree and the activity grid whenever the current record moves, so the
-            ' grid shows the campaign now named in ProfileNameTextBox.
+            ' grid shows the campaign now named in ProfileNameTextBox. There is nothing to mark in
+            ' the trees while no profile is current (an empty table, or InitializeComponent).
+            If FieldMappingsBindingSource1.Current Is Nothing Then Exit Sub
             LoadTree("")
             LoadActivities(ProfileNameTextBox.Text)
 
@@ -311,7 +313,7 @@ Partial Public Class fmConfig
     ''' Needs a selected row, because SelectedRows.Item(0) throws when none is selected. The error
     ''' is shown in the message box below.
     ''' </summary>
-    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click, EditActivityToolStripMenuItem.Click
 1:
         Try
 2:          WriteLogFile("Entered Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
@@ -358,7 +360,7 @@ Partial Public Class fmConfig
 22:
                     End If
 
-23:                 If frmWorkFlowAct.BindingTemplates.Current("TemplateID") = Me.dgActivities.SelectedRows.Item(0).Cells("TemplateID").Value Then
+23:                 If frmWorkFlowAct.BindingTemplates.Current("TemplateID") = Me.dgActivities.SelectedRows.Item(0).Cells("EmailTemplateID").Value Then
 24:                     frmWorkFlowAct.CboTemplateName.SelectedItem = frmWorkFlowAct.BindingTemplates.Current("TemplateName")
 
 25:
@@ -422,6 +424,27 @@ Partial Public Class fmConfig
 49:         MsgBox("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl)
 
 50:
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the selected activity; the Delete button and the grid's context menu both come
+    ''' here. Needs a selected row, as btnEdit_Click does.
+    ''' </summary>
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click, DeleteActivtyToolStripMenuItem1.Click
+1:
+        Try
+2:          WriteLogFile("Entered Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
+
+3:          DeleteActivity(Me.dgActivities.SelectedRows.Item(0).Cells("ActivityID").Value)
+
+4:          LoadActivities(ProfileNameTextBox.Text)
+
+5:
+        Catch ex As Exception
+6:          MsgBox("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl)
+
+7:
         End Try
     End Sub
 
@@ -588,6 +611,56 @@ Partial Public Class fmConfig
 7:
         Dim r As Integer = dbCommand.ExecuteNonQuery()
 8:
+        dbConn.Close()
+
+        Return (r)
+
+    End Function
+
+    ''' <summary>
+    ''' InsertActivity's values written over the activity ActivityID, under On Error Resume Next
+    ''' likewise. It returns the affected row count, 1 when the activity exists.
+    ''' </summary>
+    Public Function UpdateActivity(ByVal ProfileNameTextBox As String, ByVal ActName As String, ByVal ActType As Integer, ByVal DaysOut As Integer, ByVal ActComments As String, ByVal ActEmTemplateID As String, ByVal ActivityID As Integer, ByVal ActStart As String, ByVal EMSubject As String) As Integer
+        Dim dbConn As New OleDbConnection(My.Settings.WebMailToContact_CampaignsConnectionString)
+        Dim strSQL As String
+        Dim dbCommand As OleDbCommand
+
+        On Error Resume Next
+        strSQL = "update ActivityDefinitions set CampaignName = ?, ActivityName = ?, ActivityType = ?, DaysOut = ?, Description = ?, TemplateID = ?, " & _
+            "AutomaticallySendEM = ?, Reminder = ?, StartTime = ?, emailSubject = ? where ActivityID = ?"
+        dbConn.Open()
+        dbCommand = New OleDbCommand(strSQL, dbConn)
+        dbCommand.Parameters.AddWithValue("@CampaignName", If(ProfileNameTextBox, ""))
+        dbCommand.Parameters.AddWithValue("@ActivityName", If(ActName, ""))
+        dbCommand.Parameters.AddWithValue("@ActivityType", ActType)
+        dbCommand.Parameters.AddWithValue("@DaysOut", DaysOut)
+        dbCommand.Parameters.AddWithValue("@Description", If(ActComments, ""))
+        dbCommand.Parameters.AddWithValue("@TemplateID", If(ActEmTemplateID, ""))
+        dbCommand.Parameters.AddWithValue("@AutomaticallySendEM", ActEmSendImmed)
+        dbCommand.Parameters.AddWithValue("@Reminder", If(ActReminder, ""))
+        dbCommand.Parameters.AddWithValue("@StartTime", If(ActStart, ""))
+        dbCommand.Parameters.AddWithValue("@emailSubject", If(EMSubject, ""))
+        dbCommand.Parameters.AddWithValue("@ActivityID", ActivityID)
+        Dim r As Integer = dbCommand.ExecuteNonQuery()
+        dbConn.Close()
+
+        Return (r)
+
+    End Function
+
+    ''' <summary>
+    ''' Removes the activity ActivityID; returns the affected row count, 0 when nothing was removed.
+    ''' </summary>
+    Public Function DeleteActivity(ByVal ActivityID As Integer) As Integer
+        Dim dbConn As New OleDbConnection(My.Settings.WebMailToContact_CampaignsConnectionString)
+        Dim dbCommand As OleDbCommand
+
+        On Error Resume Next
+        dbConn.Open()
+        dbCommand = New OleDbCommand("delete from ActivityDefinitions where ActivityID = ?", dbConn)
+        dbCommand.Parameters.AddWithValue("@ActivityID", ActivityID)
+        Dim r As Integer = dbCommand.ExecuteNonQuery()
         dbConn.Close()
 
         Return (r)

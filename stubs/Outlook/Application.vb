@@ -38,11 +38,6 @@ Namespace Microsoft.Office.Interop.Outlook
         olEmbeddeditem = 5
     End Enum
 
-    Public Enum OlSaveAsType
-        olTXT = 0
-        olVCard = 6
-    End Enum
-
     Public Enum OlUserPropertyType
         olText = 1
         olNumber = 3
@@ -64,6 +59,7 @@ Namespace Microsoft.Office.Interop.Outlook
         End Sub
 
         Public ReadOnly Property StoreRoot As String
+        Public ReadOnly Property Version As String = "12.0.0.0"
         Public ReadOnly Property Session As [NameSpace]
 
         Friend ReadOnly Property IncomingDir As String

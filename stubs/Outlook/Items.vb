@@ -80,10 +80,6 @@ Namespace Microsoft.Office.Interop.Outlook
             If CBool(Modal) Then form.ShowDialog() Else form.Show()
         End Sub
 
-        Public Sub SaveAs(Path As String, Optional SaveAsType As OlSaveAsType = OlSaveAsType.olTXT)
-            File.WriteAllText(Path, If(SaveAsType = OlSaveAsType.olVCard, DirectCast(Me, ContactItem).VCard(), ToText()))
-        End Sub
-
         Private Shared Function NewFile(dir As String, stem As String) As String
             Dim file = Path.Combine(dir, stem & ".txt"), n = 1
             While IO.File.Exists(file)
@@ -295,23 +291,6 @@ Namespace Microsoft.Office.Interop.Outlook
         Public Property User4 As String
         Public Property Birthday As Date
         Public Property Anniversary As Date
-
-        ' A vCard 3.0 of the contact's name, work, e-mail addresses, phones, addresses and notes.
-        Friend Function VCard() As String
-            Dim esc = Function(s As String) If(s, "").Replace("\", "\\").Replace(";", "\;").Replace(",", "\,").Replace(vbCrLf, "\n").Replace(vbLf, "\n")
-            Dim adr = Function(kind As String, parts() As String) "ADR;TYPE=" & kind & ":" & String.Join(";", parts.Select(esc))
-            Dim lines = {"N:" & esc(LastName) & ";" & esc(FirstName) & ";;;", "FN:" & esc(FullName), "ORG:" & esc(CompanyName), "TITLE:" & esc(JobTitle),
-                "EMAIL;TYPE=INTERNET:" & esc(Email1Address), "EMAIL;TYPE=INTERNET:" & esc(Email2Address), "EMAIL;TYPE=INTERNET:" & esc(Email3Address),
-                "TEL;TYPE=WORK,VOICE:" & esc(BusinessTelephoneNumber), "TEL;TYPE=HOME,VOICE:" & esc(HomeTelephoneNumber),
-                "TEL;TYPE=CELL:" & esc(MobileTelephoneNumber), "TEL;TYPE=VOICE:" & esc(OtherTelephoneNumber), "TEL;TYPE=WORK,FAX:" & esc(BusinessFaxNumber),
-                adr("WORK", {"", "", BusinessAddress, "", "", "", ""}),
-                adr("HOME", {HomeAddressPostOfficeBox, "", If(HomeAddress <> "", HomeAddress, HomeAddressStreet), HomeAddressCity, HomeAddressState, HomeAddressPostalCode, HomeAddressCountry}),
-                adr("POSTAL", {OtherAddressPostOfficeBox, "", If(OtherAddress <> "", OtherAddress, OtherAddressStreet), OtherAddressCity, OtherAddressState, OtherAddressPostalCode, OtherAddressCountry}),
-                "BDAY:" & If(Birthday = Nothing, "", Birthday.ToString("yyyy-MM-dd")), "URL:" & esc(WebPage), "NOTE:" & esc(Body), "CATEGORIES:" & If(Categories, "")}
-            ' Lines with no value are left out.
-            Return "BEGIN:VCARD" & vbCrLf & "VERSION:3.0" & vbCrLf &
-                String.Concat(lines.Where(Function(l) l.Substring(l.IndexOf(":") + 1).Trim(";"c) <> "").Select(Function(l) l & vbCrLf)) & "END:VCARD" & vbCrLf
-        End Function
     End Class
 
     Public Class AppointmentItem

@@ -1,0 +1,63 @@
+Public Class WorkflowTests
+    Private ReadOnly Data As New Sandbox
+    Private ReadOnly App As New Outlook.Application(Data.Store)
+    Private ReadOnly Contact As Outlook.ContactItem
+
+    Public Sub New()
+        gOutlook = App
+        Contact = App.CreateItem(Outlook.OlItemType.olContactItem)
+        Contact.FullName = "Jane Doe" : Contact.Email1Address = "jane@example.com" : Contact.Save()
+        Data.Sqlite("WebMailToContact_Templates", "insert into Templates (TemplateName, Subject, HTML) values ('Welcome', 'Welcome', '<p>Hello [First Name] [Last Name]</p>')")
+    End Sub
+
+    Private Sub Define(ByVal name As String, ByVal type As ActTypes, ByVal daysOut As Integer, ByVal reminder As String, Optional ByVal startTime As String = "", Optional ByVal automatic As Integer = 0)
+        Data.Sqlite("WebMailToContact_Campaigns", "insert into ActivityDefinitions (CampaignName, ActivityName, ActivityType, DaysOut, Description, TemplateID, " &
+            "AutomaticallySendEM, Reminder, StartTime, EmailSubject) values ('Leads', '" & name & "', " & type & ", " & daysOut & ", 'About " & name & "', 1, " &
+            automatic & ", '" & reminder & "', '" & startTime & "', 'Welcome')")
+    End Sub
+
+    Private Function Folder(ByVal kind As Outlook.OlDefaultFolders) As List(Of Object)
+        Return App.Session.GetDefaultFolder(kind).Items.Cast(Of Object).ToList()
+    End Function
+
+    Private Function Applied() As String
+        Return Data.Sqlite("WebMailToContact_Campaigns", "select ActivityName, Status, eMail from AppliedActivities order by CampaignID")
+    End Function
+
+    <Fact>
+    Public Sub TheWorkflowBooksTheAppointmentAndTaskAndSendsTheAutomaticEmail()
+        Define("Call", ActTypes.Appt, 2, "1 hour", "14:30")
+        Define("Follow up", ActTypes.Task, 5, "1 day")
+        Define("Welcome mail", ActTypes.Email, 0, "None", automatic:=1)
+
+        WorkFlow(Contact, "Leads")
+        Assert.Equal("Welcome mail|New|jane@example.com", Applied())
+        Assert.Equal("Sent Welcome to jane@example.com", SendNextDueEmail())
+
+        Dim appt As Outlook.AppointmentItem = Folder(Outlook.OlDefaultFolders.olFolderCalendar).Single()
+        Assert.Equal(Today.AddDays(2).AddHours(14.5), appt.Start)
+        Assert.True(appt.ReminderSet)
+        Assert.Equal(60, appt.ReminderMinutesBeforeStart)
+        Assert.Equal("About Call", appt.Body)
+        Assert.Equal(1, appt.Links.Count)
+        Dim task As Outlook.TaskItem = Folder(Outlook.OlDefaultFolders.olFolderTasks).Single()
+        Assert.Equal(Today.AddDays(5), task.DueDate.Date)
+        Assert.True(task.ReminderSet)
+        Dim mail As Outlook.MailItem = Folder(Outlook.OlDefaultFolders.olFolderSentMail).Single()
+        Assert.Equal("Welcome", mail.Subject)
+        Assert.Equal("jane@example.com", mail.To)
+        Assert.Equal("<p>Hello Jane Doe</p>", mail.HTMLBody)
+        Assert.Equal("Welcome mail|Run|jane@example.com", Applied())
+    End Sub
+
+    <Fact>
+    Public Sub AnEmailNotSentAutomaticallyStaysQueued()
+        Define("Ask first", ActTypes.Email, 0, "None")
+
+        WorkFlow(Contact, "Leads")
+
+        Assert.Equal("", SendNextDueEmail())
+        Assert.Empty(Folder(Outlook.OlDefaultFolders.olFolderSentMail))
+        Assert.Equal("Ask first|New|jane@example.com", Applied())
+    End Sub
+End Class
