@@ -52,7 +52,8 @@ Public Class AddinModule
     End Sub
 
     ''' <summary>
-    ''' Hands every queued mail to ProcessIt, which takes it off the queue.
+    ''' Hands every queued mail to ProcessIt, which takes it off the queue; a mail that cannot be
+    ''' fetched is taken off here.
     ''' </summary>
     Private Sub TmrProcessEmail_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TmrProcessEmail.Tick
         TmrProcessEmail.Enabled = False
@@ -63,8 +64,8 @@ Public Class AddinModule
             Catch ex As Exception
                 WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name _
                              & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+                AddRemoveFromQueue(Queued.EntryID, Queued.StoreID, False)
             End Try
-            AddRemoveFromQueue(Queued.EntryID, Queued.StoreID, False)
         Loop
     End Sub
 

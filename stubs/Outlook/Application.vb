@@ -81,7 +81,7 @@ Namespace Microsoft.Office.Interop.Outlook
         End Function
 
         Public Function ActiveExplorer() As Explorer
-            If theExplorer Is Nothing Then theExplorer = New Explorer With {.CurrentFolder = Session.GetDefaultFolder(OlDefaultFolders.olFolderInbox)}
+            If theExplorer Is Nothing Then theExplorer = New Explorer
             Return theExplorer
         End Function
 
@@ -198,7 +198,6 @@ Namespace Microsoft.Office.Interop.Outlook
     End Class
 
     Public Class Explorer
-        Public Property CurrentFolder As MAPIFolder
         Public ReadOnly Property Selection As New Selection
 
         ' The host calls this when the user selects items in its list.
