@@ -23,6 +23,8 @@ Public Class AddinModule
 40:         GetRegData()
 50:         CheckInGracePeriod()
 60:         FixDatabase()
+            ' A table of the first release (88 columns) takes two steps to reach 99.
+65:         FixDatabase()
 70:         LoadVars()
 80:         GetContactFolders()
 90:         AdxOlFormsManager1.Initialize(Me)

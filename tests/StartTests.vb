@@ -47,7 +47,7 @@ Public Class StartTests
     Public Sub FixDatabaseUpgradesAnOldTableOneStepPerCall()
         Dim added = {"LName", "LNameAttrib", "LNameEOSText", "SplitName", "Category", "SMS", "ActiveProfile", "AttachVCard", "NoticeEmail", "AddressType", "MessageClass"}
         Data.Sqlite("WebMailToContact", String.Join(";", added.Select(Function(c) "alter table FieldMappings drop column " & c)) &
-                    ";insert into FieldMappings (ProfileName) values ('Old')")
+                    ";insert into FieldMappings (ProfileName, Subject) values ('Old', 'Contact form')")
         Dim columns = Function() CInt(Data.Sqlite("WebMailToContact", "select count(*) from pragma_table_info('FieldMappings')"))
         Assert.Equal(88, columns())
 
@@ -57,7 +57,12 @@ Public Class StartTests
         Assert.Equal(99, columns())
         FixDatabase()
         Assert.Equal(99, columns())
-        ' The profiles that were there before are switched on.
-        Assert.Equal("1", Data.Sqlite("WebMailToContact", "select ActiveProfile from FieldMappings"))
+        ' The profiles that were there before load, switched on, with the new Yes/No columns No.
+        LoadVars()
+        Assert.Equal({"Old"}, ProfileName)
+        Assert.Equal({"Contact form"}, Subject)
+        Assert.Equal({True}, ActiveProfile)
+        Assert.Equal({False}, SplitName)
+        Assert.Equal({"B"}, AddressType)
     End Sub
 End Class

@@ -14,6 +14,8 @@
 ' - Dates are stored as SQLite's ISO text (yyyy-MM-dd HH:mm:ss.fffffff), so they sort and compare
 '   in SQL; a date column holding text in the current culture (a quoted Now in the SQL) is read as
 '   a date too. YesNo columns read back as Boolean.
+' - A YesNo column added by ALTER TABLE is never Null, as the schema scripts declare theirs: the
+'   rows already there read No.
 ' - Every connection runs in WAL mode so that, as with Jet, one connection can write while another
 '   still reads the same file.
 
@@ -144,6 +146,7 @@ Namespace Global.System.Data.OleDb
                     text = "INSERT INTO " & m.Groups(1).Value & " (" & String.Join(", ", names) & ") " & m.Groups(2).Value
                 End Using
             End If
+            text = Regex.Replace(text, "^(\s*alter\s+table\s+\w+\s+add\s+(?:column\s+)?\w+\s+yesno)\s*$", "$1 NOT NULL ON CONFLICT REPLACE DEFAULT 0", RegexOptions.IgnoreCase)
             Using cmd As SqliteCommand = ToSqlite(text)
                 Return cmd.ExecuteNonQuery()
             End Using
