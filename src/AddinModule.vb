@@ -73,7 +73,8 @@ Public Class AddinModule
 
     Private Sub tmrCheckForDueActs_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrCheckForDueActs.Tick
         CheckForEMailsDueNotSendImm(False)
-        SendNextDueEmail()
+        Dim Sent As String = SendNextDueEmail()
+        If Sent <> "" Then WriteStatus(Sent)
     End Sub
 
     Private Sub btnConfigure_Click(ByVal sender As Object) Handles btnConfigure.Click

@@ -167,7 +167,7 @@ Partial Module Module1
                                 ' FullName and email address should be about the same for all addresses.
 560:                            oContact.FullName = sFullName
 570:                            If UseSenderEmail(i) = True Then
-580:                                oContact.Email1Address = item.senderName
+580:                                oContact.Email1Address = item.SenderEmailAddress
                                 Else
 600:                                oContact.Email1Address = sEmail
                                 End If
@@ -264,8 +264,8 @@ Partial Module Module1
 1430:                               WriteLogFile("Contact is saved in: " & oContact.Parent.name, True)
 
 1440:                               WriteLogFile("Contact's EntryID before move is: " & oContact.EntryID, True)
-1450:                               Call SendSMS(oContact, item, ProfileName(i), IIf(DuplicateContacts(0).Name <> "", True, False))
-1460:                               Call SendEmNOtice(oContact, item, ProfileName(i), IIf(DuplicateContacts(0).Name <> "", True, False))
+1450:                               Call SendSMS(oContact, item, ProfileName(i), IIf(DuplicateContacts.Any(Function(d) d.Name <> ""), True, False))
+1460:                               Call SendEmNOtice(oContact, item, ProfileName(i), IIf(DuplicateContacts.Any(Function(d) d.Name <> ""), True, False))
                                 End If
 1480:                           FoundOne = True
                                 ' Mark the eMail as unread and move it to the eMail Folder

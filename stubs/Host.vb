@@ -92,6 +92,8 @@ Namespace OutlookHost
                 row.SubItems.Add(If(item.Class = 43, CStr(item.ReceivedTime), ""))
                 row.Tag = item
             Next
+            ' The explorer's selection follows the list, as in Outlook.
+            List_SelectedIndexChanged(List, EventArgs.Empty)
         End Sub
 
         Private Sub List_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles List.SelectedIndexChanged

@@ -88,7 +88,8 @@ Public Class MailToContactTests
         settings.SetValue("SMSSend", 1) : settings.SetValue("SMSEMAddress", "5551234@sms.example.com")
         settings.SetValue("EMNotice", 1) : settings.SetValue("EMNoticeAddress", "boss@example.com") : settings.SetValue("EMNoticeVcard", "1")
         GetRegData()
-        Dim earlier As Outlook.ContactItem = App.Session.GetDefaultFolder(Outlook.OlDefaultFolders.olFolderContacts).Items.Add("IPM.Contact")
+        ' The earlier contact is in Contacts/Leads, so the search of Contacts finds nothing first.
+        Dim earlier As Outlook.ContactItem = Leads.Items.Add("IPM.Contact")
         earlier.FullName = "Jane Earlier" : earlier.Email1Address = "jane@example.com" : earlier.Save()
         GetContactFolders()
         LinkDupesFlag = "1"
@@ -100,7 +101,7 @@ Public Class MailToContactTests
             LinkDupesFlag = "0"
         End Try
 
-        Dim contact = Contacts().Single()
+        Dim contact = Contacts().Single(Function(c) c.FullName = "Jane Doe")
         Assert.Equal(1, contact.Attachments.Count)
         Dim sent = SentItems.Items.Cast(Of Outlook.MailItem).ToList()
         Dim sms = sent.Single(Function(m) m.To = "5551234@sms.example.com")
@@ -108,9 +109,20 @@ Public Class MailToContactTests
         Assert.StartsWith("This lead is a possible Duplicate lead", sms.Body)
         Assert.Contains("Name: Jane Doe", sms.Body)
         Dim notice = sent.Single(Function(m) m.To = "boss@example.com")
+        Assert.StartsWith("This lead is a possible Duplicate lead", notice.Body)
         Assert.Contains("Email: jane@example.com", notice.Body)
         Assert.Contains("Comments: Please call me--", notice.Body)
         Assert.Equal(1, notice.Links.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheSendersAddressIsTheContactsEmailWhenTheProfileSaysSo()
+        Data.Sqlite("WebMailToContact", "update FieldMappings set UseSenderEmail = 1")
+        DeliverLead("Jane Doe", "jane@example.com")
+
+        Assert.True(ProcessIt(Delivered(), False, "", True))
+
+        Assert.Equal("web@example.com", Contacts().Single().Email1Address)
     End Sub
 
     <Fact>

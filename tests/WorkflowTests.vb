@@ -51,6 +51,23 @@ Public Class WorkflowTests
     End Sub
 
     <Fact>
+    Public Sub TheDueTimerSendsTheEmailAndSaysSoInTheStatusPane()
+        Define("Welcome mail", ActTypes.Email, 0, "None", automatic:=1)
+        WorkFlow(Contact, "Leads")
+        Dim AddIn As New AddinModule
+        AddIn.Connect(App)
+        Dim pane As frmOutlookFeedback = AddIn.AdxOlFormsCollectionItem1.GetForm()
+
+        AddIn.tmrCheckForDueActs.Interval = 1
+        Dim until = Now.AddSeconds(10)
+        Do While pane.lbFeedback.Items.Count = 0 AndAlso Now < until
+            Application.DoEvents()
+        Loop
+
+        Assert.Contains("Sent Welcome to jane@example.com", pane.lbFeedback.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub AnEmailNotSentAutomaticallyStaysQueued()
         Define("Ask first", ActTypes.Email, 0, "None")
 
