@@ -84,7 +84,7 @@ Partial Module Module1
                 " UserFieldOutlookMap4EOSText, UserFieldOutlookMap5EOSText, UserFieldOutlookMap6EOSText, UserFieldOutlookMap7EOSText, " & _
                 " UserFieldOutlookMap8EOSText, UserFieldOutlookMap9EOSText, ZipEOSText, eMailAttribEOSText, LName, LNameAttrib, " & _
                 " LNameEOSText, SplitName, " & _
-                " Category, SMS, NoticeEmail, ActiveProfile, AttachVCard, AddressType " & _
+                " Category, SMS, NoticeEmail, ActiveProfile, AttachVCard, AddressType, MessageClass " & _
                 " from fieldmappings where profilename = ?"
             Dim conn As OleDb.OleDbConnection
             Dim StrConnectionString As String

@@ -169,11 +169,11 @@ Partial Module Module1
 
 20:         WriteLogFile("Entering: " & MethodBase.GetCurrentMethod().Name, True)
 
-40:         RegFname = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "FName", ""))
-50:         RegMI = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "MI", ""))
-60:         RegLname = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "LName", ""))
-70:         RegeMail = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "Email", ""))
-80:         RegCode = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "RegCode", ""))
+40:         RegFname = CStr(My.Computer.Registry.GetValue(RegistryRegKey, "FName", ""))
+50:         RegMI = CStr(My.Computer.Registry.GetValue(RegistryRegKey, "MI", ""))
+60:         RegLname = CStr(My.Computer.Registry.GetValue(RegistryRegKey, "LName", ""))
+70:         RegeMail = CStr(My.Computer.Registry.GetValue(RegistryRegKey, "Email", ""))
+80:         RegCode = CStr(My.Computer.Registry.GetValue(RegistryRegKey, "RegCode", ""))
 90:         SMSCarrier = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "SMSCarrier", ""))
 100:        SMSCustom = IIf(My.Computer.Registry.GetValue(RegistrySettingsKey, "SMSCustom", 0) = 0, False, True)
 110:        SMSEMAddress = CStr(My.Computer.Registry.GetValue(RegistrySettingsKey, "SMSEMAddress", ""))

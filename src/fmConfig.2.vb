@@ -234,18 +234,18 @@ Partial Public Class fmConfig
     End Sub
 
     ''' <summary>
-    ''' Writes the value being typed in the focused control into the current profile. Validate does
-    ''' that on .NET; Mono's ContainerControl.Validate does nothing, so the bindings are written too.
-    ''' A profile name being typed is checked as on leaving its box.
+    ''' Writes what every bound control shows into the current profile: the value being typed in the
+    ''' focused control (Validate does that on .NET, Mono's ContainerControl.Validate does nothing)
+    ''' and the values the form's code put into the other controls. An empty box leaves a Null value
+    ''' Null. A profile name being typed is checked as on leaving its box.
     ''' </summary>
     Private Sub CommitFocusedValue()
         If Me.ActiveControl Is ProfileNameTextBox Then ProfileNameTextBox_Leave(ProfileNameTextBox, EventArgs.Empty)
         Me.Validate()
-        If Me.ActiveControl IsNot Nothing Then
-            For Each b As Binding In Me.ActiveControl.DataBindings
-                b.WriteValue()
-            Next
-        End If
+        If FieldMappingsBindingSource1.Current Is Nothing Then Exit Sub
+        For Each b As Binding In FieldMappingsBindingSource1.CurrencyManager.Bindings
+            If Not (IsDBNull(FieldMappingsBindingSource1.Current(b.BindingMemberInfo.BindingField)) AndAlso CStr(CallByName(b.Control, b.PropertyName, CallType.Get)) = "") Then b.WriteValue()
+        Next
     End Sub
 
     Private Sub SeekToolStripTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox1.TextChanged

@@ -101,7 +101,7 @@ Partial Public Class fmConfig
 
     ' Disable or enable the email addres text box as the sender address is to be used as
     ' the contact address
-    Private Sub UseSenderEmailCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UseSenderEmailCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseSenderEmailCheckBox.CheckedChanged
         ' The text is cleared before the box is disabled, so no typed address stays next to the
         ' sender address. Unchecking only enables the box again, and the cleared text is not
         ' restored.

@@ -162,6 +162,8 @@ Partial Public Class fmConfig
 670:                tabFolders.Select()
 680:                ckEnabledProfile.Checked = False
 690:            End If
+                ' The profile itself is switched off too, as the bindings show it again afterwards.
+695:            If Not ckEnabledProfile.Checked Then ckEnabledProfile.DataBindings("Checked").WriteValue()
 700:        Else
 
 730:            ContactFolder = False

@@ -21,7 +21,14 @@ Partial Public Class fmConfig
             ' grid shows the campaign now named in ProfileNameTextBox. There is nothing to mark in
             ' the trees while no profile is current (an empty table, or InitializeComponent).
             If FieldMappingsBindingSource1.Current Is Nothing Then Exit Sub
-            LoadTree("")
+            ' Mono raises this before the bindings show the new profile: they show it first, so that
+            ' a control validated below writes into this profile what is its own.
+            For Each b As Binding In FieldMappingsBindingSource1.CurrencyManager.Bindings
+                b.ReadValue()
+            Next
+            ' A tree just read from Outlook is then replayed too, which marks the profile's folders.
+            If Not TreeLoaded Then LoadTree("")
+            If TreeLoaded Then LoadTree("")
             LoadActivities(ProfileNameTextBox.Text)
 
 4:
@@ -242,6 +249,7 @@ Partial Public Class fmConfig
 
 29:
                 Next
+                Return catList
 
 30:
             ElseIf olVer = "11" OrElse olVer = "10" Then

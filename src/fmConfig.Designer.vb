@@ -362,6 +362,7 @@ Partial Class fmConfig
         Me.SeekToolStripTextBox1.AutoSize = False
         Me.SeekToolStripTextBox1.Name = "SeekToolStripTextBox1"
         Me.SeekToolStripTextBox1.Size = New System.Drawing.Size(120, 25)
+        Me.SeekToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         '
         'ToolStripButton1
         '

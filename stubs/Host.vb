@@ -27,6 +27,10 @@ Namespace OutlookHost
             Text = "Outlook - " & root
             Size = New Size(1100, 650)
             App = New Microsoft.Office.Interop.Outlook.Application(root)
+            ' Outlook keeps the master list of its categories in the registry (names, each ending in ";").
+            Using categories = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Office\" & App.Version.Split("."c)(0) & ".0\Outlook\Categories")
+                categories.SetValue("MasterList", Encoding.Unicode.GetBytes(String.Concat(App.Session.Categories.Select(Function(c) c.Name & ";"))))
+            End Using
             List.Columns.Add("Subject", 320)
             List.Columns.Add("From / Name", 200)
             List.Columns.Add("Received", 140)

@@ -35,12 +35,12 @@ Public Class StartTests
 
     <Fact>
     Public Sub CloneRecordCopiesAProfileUnderTheNewName()
-        Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, Subject, NameAttrib, SplitName, ActiveProfile) values ('Leads', 'Contact form', 'EOL', 1, 1)")
+        Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, Subject, NameAttrib, SplitName, ActiveProfile, MessageClass) values ('Leads', 'Contact form', 'EOL', 1, 1, 'Lead')")
 
         CloneRecord("Leads copy", "Leads")
 
-        Assert.Equal("Leads|Contact form|EOL|1" & vbLf & "Leads copy|Contact form|EOL|1",
-                     Data.Sqlite("WebMailToContact", "select ProfileName, Subject, NameAttrib, SplitName from FieldMappings order by ProfileName"))
+        Assert.Equal("Leads|Contact form|EOL|1|Lead" & vbLf & "Leads copy|Contact form|EOL|1|Lead",
+                     Data.Sqlite("WebMailToContact", "select ProfileName, Subject, NameAttrib, SplitName, MessageClass from FieldMappings order by ProfileName"))
     End Sub
 
     <Fact>

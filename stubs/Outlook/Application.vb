@@ -139,6 +139,18 @@ Namespace Microsoft.Office.Interop.Outlook
             End Get
         End Property
 
+        ' The categories that the store's items carry, each once, in the order first met.
+        Public ReadOnly Property Categories As List(Of Category)
+            Get
+                Dim names As New List(Of String)
+                For Each f In Directory.GetFiles(Application.StoreRoot, "*.txt", SearchOption.AllDirectories).Where(Function(x) Not x.StartsWith(Application.IncomingDir & Path.DirectorySeparatorChar))
+                    Dim cats = OutlookItem.Load(New MAPIFolder(Session, Path.GetDirectoryName(f)), f).Categories
+                    If cats <> "" Then names.AddRange(cats.Split(","c, ";"c).Select(Function(c) c.Trim()).Where(Function(c) c <> ""))
+                Next
+                Return names.Distinct().Select(Function(n) New Category With {.Name = n}).ToList()
+            End Get
+        End Property
+
         Public Function GetDefaultFolder(FolderType As OlDefaultFolders) As MAPIFolder
             Return New MAPIFolder(Session, Path.Combine(Application.StoreRoot, DefaultFolderNames(FolderType)))
         End Function
@@ -195,6 +207,10 @@ Namespace Microsoft.Office.Interop.Outlook
     Public Class Recipient
         Public Property Name As String
         Public Property Address As String
+    End Class
+
+    Public Class Category
+        Public Property Name As String
     End Class
 
     Public Class Explorer
