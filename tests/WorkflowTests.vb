@@ -63,6 +63,7 @@ Public Class WorkflowTests
         Do While pane.lbFeedback.Items.Count = 0 AndAlso Now < until
             Application.DoEvents()
         Loop
+        AddIn.tmrCheckForDueActs.Stop()
 
         Assert.Contains("Sent Welcome to jane@example.com", pane.lbFeedback.Items.Cast(Of String))
     End Sub
