@@ -37,13 +37,12 @@ Partial Module Module1
 130:            Snoozing = False
 140:        End If
 150:        strSQL = "select  DueStartDate, CampaignID, eMailSubject, fName, lName, email , emailsubject , TemplateID from AppliedActivities " & _
-                            " where DueStartDate > datevalue(?) and Status = 'New' and SendEmImmed = false "
+                            " where DueStartDate <= ? and Status = 'New' and SendEmImmed = false "
 
 160:        objConnection.Open()
 170:        objCommand = New OleDbCommand(strSQL, objConnection)
-            ' datevalue() keeps just the date, so the bound is today's midnight. At 15:00, a row
-            ' due at 09:00 today still matches.
-            objCommand.Parameters.AddWithValue("@Now", CStr(Now()))
+            ' A row is listed once its DueStartDate has come.
+            objCommand.Parameters.Add("@Now", OleDbType.Date).Value = Now()
 180:        dataReader = objCommand.ExecuteReader()
 190:        If Not dataReader.HasRows Then
 200:            dataReader.Close()
@@ -53,7 +52,7 @@ Partial Module Module1
 240:
 250:            fEMList.dgDueEMs.Rows.Clear()
 260:            While dataReader.Read()
-270:                If GetDgRow(dataReader("CampaignID")) = 99 Then
+270:                If GetDgRow(dataReader("CampaignID")) = -1 Then
 280:                    dgRowNo = fEMList.dgDueEMs.Rows.Add()
 290:                    fEMList.dgDueEMs.Rows(dgRowNo).Cells("Send").Value = False
 300:                    fEMList.dgDueEMs.Rows(dgRowNo).Cells("Due").Value = dataReader("DueStartDate")
@@ -74,14 +73,15 @@ Partial Module Module1
 
 450:    Catch ex As System.Exception
 460:        WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If objConnection IsNot Nothing Then objConnection.Close()
 
 470:    End Try
     End Sub
 
     ''' <summary>
-    ''' Uses the same filter as the grid query, so the newest change is measured over exactly the
-    ''' rows that would be listed. If nothing matches, Max is null and the result is ten years back,
-    ''' so an existing fill time counts as current.
+    ''' The newest change to any row (a row added, sent, cancelled or edited, even one that leaves
+    ''' the list), or the due time of a listed row that has come since. If there are no rows, Max is
+    ''' null and the result is ten years back, so an existing fill time counts as current.
     ''' </summary>
     Function GetLastUpdatetToEMS() As DateTime
         Dim strSQL As String
@@ -94,12 +94,13 @@ Partial Module Module1
 40:         objConnection = New OleDbConnection(My.Settings.WebMailToContact_CampaignsConnectionString)
 50:
 100:        If Now < SnoozedUntil Then Exit Function
-110:        strSQL = "select Max(lastUpdateToData) as cnt  from AppliedActivities  where DueStartDate > datevalue(?) and Status = 'New' and SendEmImmed = false "
+110:        strSQL = "select Max(t) as cnt from (select lastUpdateToData as t from AppliedActivities union all " & _
+                     "select DueStartDate from AppliedActivities where DueStartDate <= ? and Status = 'New' and SendEmImmed = false) as u"
 
 120:        objConnection.Open()
 130:        objCommand = New OleDbCommand(strSQL, objConnection)
-            ' Same date-only bound as the grid query, so both look at the same rows.
-            objCommand.Parameters.AddWithValue("@Now", CStr(Now()))
+            ' The grid query's bound, so a row counts from the moment it is listed.
+            objCommand.Parameters.Add("@Now", OleDbType.Date).Value = Now()
 140:        dataReader = objCommand.ExecuteReader()
 150:        dataReader.Read()
 160:        If IsDBNull(dataReader("Cnt")) Then
@@ -117,12 +118,13 @@ Partial Module Module1
 
 260:    Catch ex As System.Exception
 270:        WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If objConnection IsNot Nothing Then objConnection.Close()
 
 280:    End Try
     End Function
 
     ''' <summary>
-    ''' Returns the index of the first grid row with this CampaignID, or 99 if none. The grid is
+    ''' Returns the index of the first grid row with this CampaignID, or -1 if none. The grid is
     ''' cleared before each fill, so only the current fill is matched. A repeated CampaignID keeps
     ''' its first row. An exception returns 0, so the caller skips that campaign.
     ''' </summary>
@@ -134,8 +136,8 @@ Partial Module Module1
 20:         WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
 
 30:         RowNo = 99
-            ' 99 is the not-found marker the caller tests for.
-            retRowNo = 99
+            ' -1 is the not-found marker the caller tests for; no row has that index.
+            retRowNo = -1
 
 40:         For RowNo = 0 To fEMList.dgDueEMs.RowCount - 1
 50:             If fEMList.dgDueEMs.Rows(RowNo).Cells("CampaignID").Value = passedCampaginID Then

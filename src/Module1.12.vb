@@ -465,6 +465,7 @@ Partial Module Module1
             ErrorLine = 140
             WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name() & ", Message: " & exp.Message & _
                              ",  ERL: " & Err.Erl, True)
+            If oconnection IsNot Nothing Then oconnection.Close()
             ErrorLine = 150
             Exit Try
         End Try

@@ -210,6 +210,8 @@ Partial Module Module1
 
             responseData = stream3.ReadToEnd().Trim()
         End If
+        ' Closing the response closes its stream too and frees the connection for the next call.
+        response.Close()
         Return responseData
     End Function
 
@@ -222,7 +224,7 @@ Partial Module Module1
             WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
             Return MAPIFolder.DefaultMessageClass
         Catch ex As Exception
-            WriteLogFile("Could not get the message class for " & MAPIFolder.Name & " returning xxx", True)
+            WriteLogFile("Could not get the message class (" & ex.Message & ") returning xxx", True)
             Err.Clear()
             Return "xxx"
         End Try
@@ -340,7 +342,7 @@ Partial Module Module1
         Try
 20:         WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name & _
                          ", EM: " & EntryID.ToString, True)
-            TheForm = New AddinModule
+            TheForm = CType(AddinModule.CurrentInstance, AddinModule)
 
 110:
             ' No store ID is passed to GetItemFromID, so the item is looked up by EntryID alone.
@@ -390,12 +392,13 @@ Partial Module Module1
                 End If
 390:
             End If
-480:        TheForm.tmrCheckForDueActs.Enabled = True
 490:
         Catch ex As Exception
 500:        WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name _
                          & ", Message: " & ex.ToString & ",  ERL: " & Err.Erl, True)
 510:
+        Finally
+480:        If TheForm IsNot Nothing Then TheForm.tmrCheckForDueActs.Enabled = True
         End Try
     End Sub
 End Module

@@ -55,10 +55,15 @@ Partial Module Module1
                 Else
                     ' Fetched on each pass because it is released when a folder check fails.
                     oNamespace = gOutlook.GetNamespace("MAPI")
-                    Dim itemCheckConfolder As Object = CType(oNamespace.Session, Outlook.NameSpace).GetFolderFromID(ContactFolderEntryID(i), ContactFolderStoreID(i))
+                    Dim itemCheckConfolder As Object = Nothing
+                    ' Outlook throws, rather than returning Nothing, for a folder that is gone.
+                    Try
+                        itemCheckConfolder = CType(oNamespace.Session, Outlook.NameSpace).GetFolderFromID(ContactFolderEntryID(i), ContactFolderStoreID(i))
+                    Catch
+                    End Try
                     If itemCheckConfolder Is Nothing Then
                         WriteLogFile("Not processing profile: " & ProfileName(i) & " since the contact folder is not valid", True)
-                        Marshal.ReleaseComObject(itemCheckConfolder)
+                        If itemCheckConfolder IsNot Nothing Then Marshal.ReleaseComObject(itemCheckConfolder)
                         Marshal.ReleaseComObject(oNamespace)
                         ' No per-item objects have been created yet for this profile, so only the
                         ' namespace needs releasing before skipping.
@@ -70,10 +75,13 @@ Partial Module Module1
                     ' Both folder lookups run before the sProfileName filter, so a profile with a
                     ' bad folder is logged as skipped even when it would have been filtered out
                     ' anyway.
-                    itemCheckEmailFolder = CType(oNamespace.Session, Outlook.NameSpace).GetFolderFromID(eMailFolderEntryID(i), eMailFolderStoreID(i))
+                    Try
+                        itemCheckEmailFolder = CType(oNamespace.Session, Outlook.NameSpace).GetFolderFromID(eMailFolderEntryID(i), eMailFolderStoreID(i))
+                    Catch
+                    End Try
                     If itemCheckEmailFolder Is Nothing Then
                         WriteLogFile("Not processing profile: " & ProfileName(i) & " since the email folder is not valid", True)
-                        Marshal.ReleaseComObject(itemCheckEmailFolder)
+                        If itemCheckEmailFolder IsNot Nothing Then Marshal.ReleaseComObject(itemCheckEmailFolder)
                         Marshal.ReleaseComObject(oNamespace)
                         ' Same skip as for the contact folder; the item is neither checked nor
                         ' moved for this profile.
@@ -283,7 +291,7 @@ Partial Module Module1
 1710:                                       WriteLogFile("eMail was in folder: " & item.parent.name, True)
 1720:                                       WriteLogFile("eMail's EntryID before move is: " & item.entryid, True)
 
-1730:                                       item.Move(oFolder)
+1730:                                       item = item.Move(oFolder)
                                             item.unread = True 'Why was this changed to true?  We want the contact item to read not the email that is being moved to the dump folder
                                             ' I do not want the contact to be unread
 

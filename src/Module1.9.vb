@@ -57,6 +57,7 @@ Partial Module Module1
 350:
         Catch ex As Exception
 360:        WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
 370:
         End Try
     End Sub
@@ -87,6 +88,7 @@ Partial Module Module1
 130:
         Catch ex As Exception
 140:        WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
 150:
         End Try
     End Sub
@@ -251,6 +253,7 @@ Partial Module Module1
 1030:
         Catch ex As Exception
 1040:       WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
 1050:
         End Try
     End Sub
@@ -296,14 +299,15 @@ Partial Module Module1
 120:
         Catch ex As Exception
 130:        WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
 140:
         End Try
         ' 0 when the insert failed.
         Return Rtrn
     End Function
     ''' <summary>
-    ''' Handles one due row per call, whichever the reader returns first. datevalue drops the time
-    ''' part, so rows due any time today or later qualify. Returns "" when no row is due.
+    ''' Handles one due row per call, whichever the reader returns first: a row is due once its
+    ''' DueStartDate has come. Returns "" when no row is due.
     ''' </summary>
     Public Function SendNextDueEmail() As String
         Dim oConnect As OleDbConnection
@@ -327,13 +331,15 @@ Partial Module Module1
 80:
 90:
 100:        CheckForEMailsDueNotSendImm(False)
-110:        sSQL = "select CampaignID, TemplateID, SendEmImmed, fName, lName, email , emailsubject  from AppliedActivities  where DueStartDate > datevalue('" & Now() & "') and Status = 'New' and SendEmImmed = true "
+110:        sSQL = "select CampaignID, TemplateID, SendEmImmed, fName, lName, email , emailsubject  from AppliedActivities  where DueStartDate <= ? and Status = 'New' and SendEmImmed = true "
 120:        oConnect.Open()
 130:        oCommand = New OleDbCommand(sSQL, oConnect)
+            oCommand.Parameters.Add("@Now", OleDbType.Date).Value = Now()
 140:        oReader = oCommand.ExecuteReader()
 150:        If oReader.HasRows = False Then
 160:            oReader.Close()
 170:            oCommand.Cancel()
+                oConnect.Close()
 180:            Return ""
             Else
 200:            oReader.Read()
@@ -359,6 +365,7 @@ Partial Module Module1
 390:
         Catch ex As Exception
 400:        WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
 410:
         End Try
     End Function
@@ -405,6 +412,7 @@ Partial Module Module1
 220:
         Catch ex As Exception
 230:        WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
             Template.HTML = "ERROR"
             Template.Subject = ""
 240:
@@ -436,6 +444,7 @@ Partial Module Module1
 110:
         Catch ex As Exception
 120:        WriteLogFile("Error Sub: " & MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            If oConnect IsNot Nothing Then oConnect.Close()
 130:
         End Try
         ' 0 after a logged error, otherwise the number of rows updated.

@@ -43,7 +43,7 @@ Public Class PendingEmails
 50:             AppliedActivitiesDataGridView.Rows(AppliedActivitiesDataGridView.CurrentCell.RowIndex).Selected = False
 60:             AppliedActivitiesDataGridView.Rows(hti.RowIndex).Selected = True
 70:             If AppliedActivitiesDataGridView.Columns(hti.ColumnIndex).Selected Then
-80:                 AppliedActivitiesDataGridView.ContextMenuStrip.Show(AppliedActivitiesDataGridView, New Point(hti.RowIndex, hti.ColumnIndex))
+80:                 AppliedActivitiesDataGridView.ContextMenuStrip.Show(AppliedActivitiesDataGridView, e.Location)
 110:
                 End If
 120:
@@ -82,13 +82,14 @@ Public Class PendingEmails
         Catch ex As Exception
 60:         WriteLogFile("Error Sub: " + System.Reflection.MethodBase.GetCurrentMethod().Name() _
                           + ", Message: " + ex.Message + ",  ERL: " + CStr(Err.Erl), True)
+            MsgBox("The e-mails were not cancelled: " & ex.Message, MsgBoxStyle.Critical)
 70:
         End Try
     End Sub
 
     ''' <summary>
-    ''' Edits only the first selected row. With no row selected, SelectedRows(0) throws and the
-    ''' error is only logged.
+    ''' Edits only the first selected row. With no row selected, SelectedRows(0) throws; that error,
+    ''' like a failed save, is logged and shown.
     ''' </summary>
     Private Sub EditEmailToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditEmailToolStripMenuItem1.Click
 
@@ -105,7 +106,7 @@ Public Class PendingEmails
 80:         frm.dtpDate.Value = AppliedActivitiesDataGridView.SelectedRows(0).Cells("DueStartDateCol").Value
 90:         frm.cboStatus.SelectedItem = AppliedActivitiesDataGridView.SelectedRows(0).Cells("statusCol").Value
 100:        frm.ckPrompt.Checked = AppliedActivitiesDataGridView.SelectedRows(0).Cells("SendEmImmed").Value
-110:        frm.ShowDialog()
+110:        If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 120:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("eMailSubject").Value = frm.txtEmailSubject.Text
 130:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("FName").Value = frm.txtFirstName.Text
 140:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("LName").Value = frm.txtLastName.Text
@@ -115,8 +116,8 @@ Public Class PendingEmails
 170:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("statusCol").Value = frm.cboStatus.SelectedItem
 180:        AppliedActivitiesDataGridView.SelectedRows(0).Cells("SendEmImmed").Value = frm.ckPrompt.Checked
 190:        frm.Close()
-            ' Grid values are written back however the edit dialog was closed, and the row is then
-            ' saved at once.
+            ' Grid values are written back only when the edit dialog was closed with OK, and the row
+            ' is then saved at once.
             BindingSource1.EndEdit()
 
             AppliedActivitiesTableAdapter.Update(WebMailToContact_CampaignsDataSet.AppliedActivities)
@@ -125,6 +126,7 @@ Public Class PendingEmails
         Catch ex As Exception
 220:        WriteLogFile("Error Sub: " + System.Reflection.MethodBase.GetCurrentMethod().Name() _
                           + ", Message: " + ex.Message + ",  ERL: " + CStr(Err.Erl), True)
+            MsgBox("The e-mail was not saved: " & ex.Message, MsgBoxStyle.Critical)
 230:
         End Try
     End Sub

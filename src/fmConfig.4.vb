@@ -5,8 +5,8 @@ Partial Public Class fmConfig
     ''' Saves edited field mappings in a fixed order. CommitFocusedValue commits the value still held
     ''' by the focused control, and EndEdit moves the current row edit into the dataset; without them,
     ''' Update would miss the row being edited. Update then writes the changed FieldMappings rows to
-    ''' the data store. Any error is only logged, not shown or rethrown, so the user gets no notice,
-    ''' and rows that were not written keep their changes in the dataset. The numeric labels 1: to
+    ''' the data store. Any error is logged and shown to the user, and rows that were not written keep
+    ''' their changes in the dataset. The numeric labels 1: to
     ''' 9: let Err.Erl report the last label reached before the error, so the logged ERL shows which
     ''' step failed. If the error comes before any label is reached, ERL is logged as 0. A profile
     ''' without a name is refused first; after a good update the settings are written back, LoadVars
@@ -26,6 +26,7 @@ Partial Public Class fmConfig
             lblMessage.Text = "Saved at " & TimeOfDay
 7:      Catch ex As Exception
 8:          WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            MsgBox("The profile was not saved: " & ex.Message, MsgBoxStyle.Critical)
 9:      End Try
     End Sub
 

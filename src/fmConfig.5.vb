@@ -253,11 +253,11 @@ Partial Public Class fmConfig
 
     'If user has entered a text in the Comments Text box and has NOT selected an attribute value for
     ' this field then choose the first one for user in the combo box
-    Private Sub CommentsTextBox1_ContextMenuChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommentsTextBox1.ContextMenuChanged
+    Private Sub CommentsTextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommentsTextBox1.Leave
         Dim ex As Exception
         Dim ErrString() As String
 1:      Try
-2:          WriteLogFile("Entered: WebMail2Contact.fmConfig.CommentsTextBox1_ContextMenuChanged", True)
+2:          WriteLogFile("Entered: WebMail2Contact.fmConfig.CommentsTextBox1_Leave", True)
 3:          If CommentsTextBox1.TextLength > 0 And CommentsAttribComboBox.SelectedIndex = -1 Then ' Nothing selected as yet
                 ' Setting SelectedIndex raises CommentsAttribComboBox.SelectedIndexChanged, which
                 ' shows or hides the Comments custom-text box.

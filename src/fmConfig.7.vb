@@ -163,8 +163,8 @@ Partial Public Class fmConfig
         End If
     End Sub
     Private Sub Address1TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Address1TextBox1.TextChanged
-        If NameTextBox1.Text.Length > 0 And NameAttribComboBox.SelectedIndex < 0 Then
-            NameAttribComboBox.SelectedIndex = 0
+        If Address1TextBox1.Text.Length > 0 And Address1AttribComboBox.SelectedIndex < 0 Then
+            Address1AttribComboBox.SelectedIndex = 0
         End If
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class fmConfig
 
 8:
             Else
-9:              InsertActivity(ProfileNameTextBox.Text, ActName, ActType, ActDaysOut, ActComments, ActEmTemplateID, ActStartTime, ActEMSubject)
+9:              If InsertActivity(ProfileNameTextBox.Text, ActName, ActType, ActDaysOut, ActComments, ActEmTemplateID, ActStartTime, ActEMSubject) = 0 Then MsgBox("The activity was not added", MsgBoxStyle.Critical)
 
 10:             LoadActivities(ProfileNameTextBox.Text)
 
@@ -420,7 +420,7 @@ Partial Public Class fmConfig
 
 44:
             Else
-45:             UpdateActivity(ProfileNameTextBox.Text, ActName, ActType, ActDaysOut, ActComments, ActEmTemplateID, Me.dgActivities.SelectedRows.Item(0).Cells("ActivityID").Value, ActStartTime, ActEMSubject)
+45:             If UpdateActivity(ProfileNameTextBox.Text, ActName, ActType, ActDaysOut, ActComments, ActEmTemplateID, Me.dgActivities.SelectedRows.Item(0).Cells("ActivityID").Value, ActStartTime, ActEMSubject) = 0 Then MsgBox("The activity was not saved", MsgBoxStyle.Critical)
 
 46:             LoadActivities(ProfileNameTextBox.Text)
 
@@ -444,7 +444,7 @@ Partial Public Class fmConfig
         Try
 2:          WriteLogFile("Entered Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
 
-3:          DeleteActivity(Me.dgActivities.SelectedRows.Item(0).Cells("ActivityID").Value)
+3:          If DeleteActivity(Me.dgActivities.SelectedRows.Item(0).Cells("ActivityID").Value) = 0 Then MsgBox("The activity was not deleted", MsgBoxStyle.Critical)
 
 4:          LoadActivities(ProfileNameTextBox.Text)
 
@@ -575,7 +575,7 @@ Partial Public Class fmConfig
                 Me.dgActivities.Rows(hti.RowIndex).Selected = True
 
 
-                Me.dgActivities.ContextMenuStrip.Show(Me.dgActivities, New Point(hti.RowIndex, hti.ColumnIndex))
+                Me.dgActivities.ContextMenuStrip.Show(Me.dgActivities, e.Location)
             End If
 
         End If

@@ -80,12 +80,12 @@ Public Class frmDueEmails
                 WriteLogFile("Entering: " & Reflection.MethodBase.GetCurrentMethod().Name, True)
                 ' Send and Cancel must not both be ticked. The column just edited wins: index 0 is
                 ' Send and index 3 is Cancel, matching the designer's column order.
-                If Me.dgDueEMs.SelectedRows.Item(0).Cells("Cancel").Value And Me.dgDueEMs.SelectedRows.Item(0).Cells("Send").Value Then
+                If Me.dgDueEMs.Rows(e.RowIndex).Cells("Cancel").Value And Me.dgDueEMs.Rows(e.RowIndex).Cells("Send").Value Then
                     If e.ColumnIndex = 0 Then
-                        Me.dgDueEMs.SelectedRows.Item(0).Cells("Cancel").Value = Not Me.dgDueEMs.SelectedRows.Item(0).Cells("Send").Value
+                        Me.dgDueEMs.Rows(e.RowIndex).Cells("Cancel").Value = Not Me.dgDueEMs.Rows(e.RowIndex).Cells("Send").Value
                     Else
                         If e.ColumnIndex = 3 Then
-                            Me.dgDueEMs.SelectedRows.Item(0).Cells("Send").Value = Not Me.dgDueEMs.SelectedRows.Item(0).Cells("Cancel").Value
+                            Me.dgDueEMs.Rows(e.RowIndex).Cells("Send").Value = Not Me.dgDueEMs.Rows(e.RowIndex).Cells("Cancel").Value
                         End If
                     End If
 
@@ -128,7 +128,7 @@ Public Class frmDueEmails
                 ' SelectedRows, which the menu handlers read.
                 Me.dgDueEMs.Rows.Item(Me.dgDueEMs.CurrentCell.RowIndex).Selected = False
                 Me.dgDueEMs.Rows.Item(hti.RowIndex).Selected = True
-                Me.dgDueEMs.ContextMenuStrip.Show(Me.dgDueEMs, New Point(hti.RowIndex, hti.ColumnIndex))
+                Me.dgDueEMs.ContextMenuStrip.Show(Me.dgDueEMs, e.Location)
             End If
         End If
     End Sub
@@ -207,7 +207,9 @@ Public Class frmDueEmails
         For i As Integer = 0 To fEMList.dgDueEMs.RowCount - 1
             If fEMList.dgDueEMs.Rows(i).Cells("cancel").Value Or _
             fEMList.dgDueEMs.Rows(i).Cells("send").Value Then
-                UpdateASppliedAct(fEMList.dgDueEMs.Rows(i).Cells("CampaignID").Value, fEMList.dgDueEMs.Rows(i).Cells("send").Value, fEMList.dgDueEMs.Rows(i).Cells("cancel").Value)
+                If UpdateASppliedAct(fEMList.dgDueEMs.Rows(i).Cells("CampaignID").Value, fEMList.dgDueEMs.Rows(i).Cells("send").Value, fEMList.dgDueEMs.Rows(i).Cells("cancel").Value) = 0 Then
+                    MsgBox("The e-mail " & fEMList.dgDueEMs.Rows(i).Cells("Subject").Value & " could not be updated", MsgBoxStyle.Critical)
+                End If
             End If
         Next
         CheckForEMailsDueNotSendImm(True)
@@ -216,7 +218,7 @@ Public Class frmDueEmails
 
     ''' <summary>
     ''' Send takes precedence over cancel. Returns -1 when neither is set, otherwise the number of
-    ''' rows updated.
+    ''' rows updated, which is 0 when the update failed.
     ''' </summary>
     Public Function UpdateASppliedAct(ByVal lCampaignID As Integer, ByVal lSend As Boolean, ByVal lcancel As Boolean) As Integer
         Dim conn As New OleDb.OleDbConnection(My.Settings.WebMailToContact_CampaignsConnectionString)
@@ -230,14 +232,14 @@ Public Class frmDueEmails
         If lSend Then
             sSql = "update AppliedActivities  set  " & _
                         " SendEmImmed = true , " & _
-                        "lastUpdateToData = '" & Now & "' " & _
-                        "where CampaignID = " & lCampaignID
+                        "lastUpdateToData = ? " & _
+                        "where CampaignID = ?"
         Else
             If lcancel Then
                 sSql = "update AppliedActivities  set  " & _
                           " Status = 'Canceled', " & _
-                          "lastUpdateToData = '" & Now & "' " & _
-                          "where CampaignID = " & lCampaignID
+                          "lastUpdateToData = ? " & _
+                          "where CampaignID = ?"
             Else
                 Return -1
             End If
@@ -246,6 +248,8 @@ Public Class frmDueEmails
         conn.Open()
 
         cmd = New OleDb.OleDbCommand(sSql, conn)
+        cmd.Parameters.Add("@lastUpdateToData", OleDb.OleDbType.Date).Value = Now()
+        cmd.Parameters.AddWithValue("@CampaignID", lCampaignID)
 
         sSql = "update AppliedActivities  set  " & _
                         " SendEmImmed = true " & _

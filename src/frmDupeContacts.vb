@@ -63,9 +63,9 @@ Public Class frmDupeContacts
                             GC.Collect()
                             ' Bracketing every ID with Chr(0) makes only a whole entry ID count,
                             ' never part of a longer one.
-                            If InStr(1, Chr(0) & Join(lstEntryIDs, Chr(0)) & Chr(0), Chr(0) & currentEntryID & Chr(0), CompareMethod.Binary) = 0 Then
+                            If InStr(1, Chr(0) & Join(lstEntryIDs, Chr(0)) & Chr(0), Chr(0) & oItems.Item(i).entryid & Chr(0), CompareMethod.Binary) = 0 Then
                                 cign = cign & IIf(cign = "", "", vbCrLf) & oItems.Item(i).FullName & " in " & oItems.Item(i).parent.name.ToString 'include the folder name that matched
-                                ListBox1.Items.Add(FullName & "in the folder " & FolderName & " matches the contact " & oItems.Item(i).FullName & " in the folder " & oItems.Item(i).parent.name.ToString)
+                                ListBox1.Items.Add(FullName & " in the folder " & FolderName & " matches the contact " & oItems.Item(i).FullName & " in the folder " & oItems.Item(i).parent.name.ToString)
                                 ReDim Preserve lstEntryIDs(counter)
                                 lstEntryIDs(counter) = oItems.Item(i).entryid
                             End If
@@ -114,12 +114,15 @@ Public Class frmDupeContacts
                 ' Lets Escape key presses and repaints through while the scan holds the UI thread;
                 ' without it QuitLoop could not be set mid-scan.
                 Application.DoEvents() 'free up the time
+                ' A distribution list in the folder has no e-mail address or name of its own.
+                If Not TypeOf oItems.Item(j) Is Outlook.ContactItem Then Continue For
                 ' Only Email1Address is looked up, so two contacts sharing Email1Address are
                 ' listed twice, once from each side.
                 lst = DupContact(oItems.Item(j).Email1Address, oItems.Item(j).entryid.ToString, oItems.Item(j).fullname.ToString, oItems.Item(j).parent.name.ToString)
                 StatusBar.Text = "Processing item #: " & counter.ToString & " in Folder=" & oItems.Item(j).parent.name.ToString & ", item: " & oItems.Item(j).fullname.ToString
                 If QuitLoop = True Then Exit For
             Next
+            If QuitLoop = True Then Exit For
         Next
         myNameSpace = Nothing
         oFolder = Nothing

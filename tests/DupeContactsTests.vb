@@ -12,16 +12,19 @@ Public Class DupeContactsTests
             Dim contact As Outlook.ContactItem = c.Item1.Items.Add("IPM.Contact")
             contact.FullName = c.Item2 : contact.Email1Address = c.Item3 : contact.Save()
         Next
+        ' A distribution list in the folder is no contact and is passed over.
+        Dim team As Outlook.MailItem = contactsFolder.Items.Add("IPM.DistList")
+        team.Subject = "Team" : team.Save()
         GetContactFolders()
 
         Using screen As New frmDupeContacts
             screen.GetDupes()
 
             Dim lines = screen.ListBox1.Items.Cast(Of String).OrderBy(Function(l) l).ToList()
-            Assert.Equal({"Ann Onein the folder Contacts matches the contact Ann Two in the folder Leads",
-                          "Ann Twoin the folder Leads matches the contact Ann One in the folder Contacts",
-                          "Bob Onein the folder Contacts matches the contact Bob Two in the folder Contacts",
-                          "Bob Twoin the folder Contacts matches the contact Bob One in the folder Contacts"}, lines)
+            Assert.Equal({"Ann One in the folder Contacts matches the contact Ann Two in the folder Leads",
+                          "Ann Two in the folder Leads matches the contact Ann One in the folder Contacts",
+                          "Bob One in the folder Contacts matches the contact Bob Two in the folder Contacts",
+                          "Bob Two in the folder Contacts matches the contact Bob One in the folder Contacts"}, lines)
             Assert.Equal("Complete looking for Duplicates", screen.StatusBar.Text)
         End Using
     End Sub

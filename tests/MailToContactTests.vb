@@ -48,6 +48,8 @@ Public Class MailToContactTests
         Deliver("Newsletter", "Name: Not A Lead")
 
         App.DeliverIncoming()
+        ' The running add-in's own timer takes the queue.
+        Assert.True(AddIn.TmrProcessEmail.Enabled)
         Dim until = Now.AddSeconds(20)
         Do While Processed.Items.Count < 2 AndAlso Now < until
             Application.DoEvents()
@@ -71,6 +73,20 @@ Public Class MailToContactTests
         App.DeliverIncoming()
         Return Inbox.Items(Inbox.Items.Count)
     End Function
+
+    <Fact>
+    Public Sub AProfileWhoseFolderIsGoneIsSkippedAndTheNextOneTakesTheMail()
+        Dim gone = App.Session.GetDefaultFolder(Outlook.OlDefaultFolders.olFolderContacts).Folders.Add("Old")
+        Data.Sqlite("WebMailToContact", "update FieldMappings set rowid = 5;" &
+            "insert into FieldMappings (rowid, ProfileName, Subject, SubjectAttrib, Name, NameAttrib, ContactFolderEntryID, ContactFolderStoreID, eMailFolderEntryID, eMailFolderStoreID, ActiveProfile) " &
+            "select 1, 'Old', Subject, SubjectAttrib, Name, NameAttrib, '" & gone.EntryID & "', ContactFolderStoreID, eMailFolderEntryID, eMailFolderStoreID, 1 from FieldMappings")
+        Directory.Delete(Path.Combine(Data.Store, "Contacts", "Old"))
+        DeliverLead("Jane Doe", "jane@example.com")
+
+        Assert.True(ProcessIt(Delivered(), False, "", True))
+
+        Assert.Equal("Jane Doe", Contacts().Single().FullName)
+    End Sub
 
     <Fact>
     Public Sub AMatchingMailWithoutTheNameMakesNoContact()

@@ -25,6 +25,31 @@ Public Class ProfileEditorTests
     End Sub
 
     <Fact>
+    Public Sub ASaveOrAnActivityThatCannotBeWrittenIsReported()
+        Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, Subject, ActiveProfile, AddressType) values ('Leads', 'Old subject', 1, 'B')")
+
+        Using editor As New fmConfig
+            editor.Show()
+            For Each dataFile In {"WebMailToContact", "WebMailToContact_Campaigns"}
+                File.Move(Path.Combine(Data.Folder, dataFile & ".mdb"), Path.Combine(Data.Folder, dataFile & ".away"))
+            Next
+            editor.SubjectTextBox.Text = "Contact form"
+            Using dialogs As New DialogWatcher(Sub(dialog)
+                                                   Dim activity = TryCast(dialog, frmWorkFlowActivity)
+                                                   If activity Is Nothing Then dialog.Close() : Exit Sub
+                                                   activity.tbActName.Text = "Call back"
+                                                   activity.rbTask.Checked = True
+                                                   activity.OK_Button.PerformClick()
+                                               End Sub)
+                editor.SaveToolStripButton.PerformClick()
+                editor.TabControl1.SelectedTab = editor.TabWorkFlow
+                editor.btnAdd.PerformClick()
+                Assert.Equal({"MessageBoxForm", "frmWorkFlowActivity", "MessageBoxForm"}, dialogs.Shown)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesWhatTheControlsShowAndANullStaysEmpty()
         For Each profile In {"Leads", "Orders"}
             Data.Sqlite("WebMailToContact", "insert into FieldMappings (ProfileName, ActiveProfile, ContactFolderEntryID, ContactFolderStoreID, eMailFolderEntryID, eMailFolderStoreID) values ('" & profile & "', 1, '', '', '', '')")

@@ -28,3 +28,27 @@ Public Class Sandbox
     End Function
 
 End Class
+
+''' <summary>
+''' While it lives, each modal dialog that opens (a message box, an edit form) is noted in Shown by
+''' its type name and handed to answer, or else closed.
+''' </summary>
+Public Class DialogWatcher
+    Implements IDisposable
+    Public ReadOnly Shown As New List(Of String)
+    Private ReadOnly Ticker As New System.Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New(Optional ByVal answer As Action(Of Form) = Nothing)
+        AddHandler Ticker.Tick, Sub()
+                                    For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                                        Shown.Add(dialog.GetType().Name)
+                                        If answer Is Nothing Then dialog.Close() Else answer(dialog)
+                                    Next
+                                End Sub
+        Ticker.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ticker.Dispose()
+    End Sub
+End Class

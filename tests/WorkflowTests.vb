@@ -29,10 +29,14 @@ Public Class WorkflowTests
         Define("Call", ActTypes.Appt, 2, "1 hour", "14:30")
         Define("Follow up", ActTypes.Task, 5, "1 day")
         Define("Welcome mail", ActTypes.Email, 0, "None", automatic:=1)
+        Define("Week later", ActTypes.Email, 7, "None", automatic:=1)
 
         WorkFlow(Contact, "Leads")
-        Assert.Equal("Welcome mail|New|jane@example.com", Applied())
+        Assert.Equal("Welcome mail|New|jane@example.com" & vbLf & "Week later|New|jane@example.com", Applied())
+        ' An e-mail goes out once it is due, also a day late, and not before.
+        Data.Sqlite("WebMailToContact_Campaigns", "update AppliedActivities set DueStartDate = datetime(DueStartDate, '-1 day') where ActivityName = 'Welcome mail'")
         Assert.Equal("Sent Welcome to jane@example.com", SendNextDueEmail())
+        Assert.Equal("", SendNextDueEmail())
 
         Dim appt As Outlook.AppointmentItem = Folder(Outlook.OlDefaultFolders.olFolderCalendar).Single()
         Assert.Equal(Today.AddDays(2).AddHours(14.5), appt.Start)
@@ -47,7 +51,7 @@ Public Class WorkflowTests
         Assert.Equal("Welcome", mail.Subject)
         Assert.Equal("jane@example.com", mail.To)
         Assert.Equal("<p>Hello Jane Doe</p>", mail.HTMLBody)
-        Assert.Equal("Welcome mail|Run|jane@example.com", Applied())
+        Assert.Equal("Welcome mail|Run|jane@example.com" & vbLf & "Week later|New|jane@example.com", Applied())
     End Sub
 
     <Fact>
