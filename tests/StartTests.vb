@@ -44,6 +44,36 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ThePostHelperGivesEachConnectionBack()
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start() : Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port : free.Stop()
+        Dim site As New Net.HttpListener
+        site.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        site.Start()
+        ' The site answers every post with a redirect, whose body the helper never reads.
+        Dim server As New Threading.Thread(Sub()
+                                               Try
+                                                   Do
+                                                       Dim context = site.GetContext()
+                                                       context.Response.StatusCode = 302
+                                                       context.Response.RedirectLocation = "http://127.0.0.1:" & port & "/thanks"
+                                                       context.Response.Close()
+                                                   Loop
+                                               Catch ex As Exception ' the listener stopped
+                                               End Try
+                                           End Sub) With {.IsBackground = True}
+        server.Start()
+        Try
+            ' More posts than the two connections a site gets at once.
+            For i = 1 To 4
+                Assert.Equal("http://127.0.0.1:" & port & "/thanks", HttpPostRedirect("http://127.0.0.1:" & port & "/form", "a=" & i, Nothing, New Net.CookieContainer))
+            Next
+        Finally
+            site.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FixDatabaseUpgradesAnOldTableOneStepPerCall()
         Dim added = {"LName", "LNameAttrib", "LNameEOSText", "SplitName", "Category", "SMS", "ActiveProfile", "AttachVCard", "NoticeEmail", "AddressType", "MessageClass"}
         Data.Sqlite("WebMailToContact", String.Join(";", added.Select(Function(c) "alter table FieldMappings drop column " & c)) &
