@@ -222,7 +222,7 @@ Partial Module Module1
             oSafeMail.item = oMailItem
             ErrorLine = 120
             ' The notice goes to the address of the profile's own user, not to EMNoticeAddress.
-            oSafeMail.To = CType(oNS, Outlook.NameSpace).CurrentUser.Address
+            oSafeMail.To = oNS.CurrentUser.Address
             ErrorLine = 130
             oSafeMail.Subject = "Possible Duplicate Contact Processed by - WebMail2Contact"
             ErrorLine = 140

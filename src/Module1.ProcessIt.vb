@@ -58,7 +58,7 @@ Partial Module Module1
                     Dim itemCheckConfolder As Object = Nothing
                     ' Outlook throws, rather than returning Nothing, for a folder that is gone.
                     Try
-                        itemCheckConfolder = CType(oNamespace.Session, Outlook.NameSpace).GetFolderFromID(ContactFolderEntryID(i), ContactFolderStoreID(i))
+                        itemCheckConfolder = oNamespace.Session.GetFolderFromID(ContactFolderEntryID(i), ContactFolderStoreID(i))
                     Catch
                     End Try
                     If itemCheckConfolder Is Nothing Then
@@ -76,7 +76,7 @@ Partial Module Module1
                     ' bad folder is logged as skipped even when it would have been filtered out
                     ' anyway.
                     Try
-                        itemCheckEmailFolder = CType(oNamespace.Session, Outlook.NameSpace).GetFolderFromID(eMailFolderEntryID(i), eMailFolderStoreID(i))
+                        itemCheckEmailFolder = oNamespace.Session.GetFolderFromID(eMailFolderEntryID(i), eMailFolderStoreID(i))
                     Catch
                     End Try
                     If itemCheckEmailFolder Is Nothing Then
@@ -152,7 +152,7 @@ Partial Module Module1
 1510:                               If ContactFolderEntryID(i) <> "" Then
                                         ' The contact folder is looked up again here, even though
                                         ' the check above already resolved it for this profile.
-                                        oFolder = CType(gOutlook.Session, Outlook.NameSpace).GetFolderFromID(ContactFolderEntryID(i), ContactFolderStoreID(i))
+                                        oFolder = gOutlook.Session.GetFolderFromID(ContactFolderEntryID(i), ContactFolderStoreID(i))
                                     Else
                                         ' An empty entry ID falls back to the default Contacts
                                         ' folder of the MAPI namespace.
@@ -284,7 +284,7 @@ Partial Module Module1
 1650:                           Marshal.ReleaseComObject(oContactSafe)
 
 1660:                           If eMailFolderEntryID(i) <> "" Then
-1670:                               oFolder = CType(gOutlook.Session, Outlook.NameSpace).GetFolderFromID(eMailFolderEntryID(i), eMailFolderStoreID(i))
+1670:                               oFolder = gOutlook.Session.GetFolderFromID(eMailFolderEntryID(i), eMailFolderStoreID(i))
 1680:                               If oFolder Is Nothing = False And oFolder.EntryID <> item.parent.entryid Then
 1690:                                   If TestIt = False Then
 1700:                                       WriteLogFile("Moving email with subject: " & item.subject & " to folder" & oFolder.Name, True)

@@ -95,8 +95,8 @@ Partial Module Module1
 120:        Dim CloneCmd As New OleDb.OleDbCommand(gSQLString, conn)
             ' OleDb matches parameters by position, not by name, so these two calls must stay in
             ' the same order as the two ? marks. Appending "" turns Nothing into an empty string.
-            CloneCmd.Parameters.AddWithValue("NewName", CStr(NewName & ""))
-            CloneCmd.Parameters.AddWithValue("CurrentName", CStr(CurrentName & ""))
+            CloneCmd.Parameters.AddWithValue("NewName", NewName & "")
+            CloneCmd.Parameters.AddWithValue("CurrentName", CurrentName & "")
             ' Holds the number of rows copied. Zero means no profile had CurrentName.
             Dim RowsRtd As Integer
 130:        RowsRtd = CloneCmd.ExecuteNonQuery()
