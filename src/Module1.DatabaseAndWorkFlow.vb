@@ -71,7 +71,6 @@ Partial Module Module1
         Dim oConnect As OleDbConnection
         Dim oCommand As OleDbCommand
         Dim sConnectionString As String
-        Dim Rtrn As Integer
 
 10:     Try
 20:         WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
@@ -83,7 +82,7 @@ Partial Module Module1
 80:         oConnect = New OleDbConnection(sConnectionString)
 90:         oConnect.Open()
 100:        oCommand = New OleDbCommand("ALTER TABLE fieldmappings ADD " & Colname & " " & ColType & IIf(DefaultVal = "none", "", " DEFAULT " & DefaultVal), oConnect)
-110:        Rtrn = oCommand.ExecuteNonQuery
+110:        oCommand.ExecuteNonQuery()
 120:        oConnect.Close()
 130:
         Catch ex As Exception
@@ -107,7 +106,6 @@ Partial Module Module1
         Dim mytask As Outlook.TaskItem
 
         Dim myDateDue As Date
-        Dim myTimeDue As Date
         Dim myNewDateDue As Date
         Dim sReminder As String
         Dim ReminderDays As Integer
@@ -178,7 +176,7 @@ Partial Module Module1
 480:
 490:                        sStartTime = oReader("StartTime")
 500:                        aStartTime = sStartTime.Split(":")
-510:                        myTimeDue = New Date
+510:
 520:                        myDateDue = New Date(myDateDue.Year, myDateDue.Month, myDateDue.Day, aStartTime(0), aStartTime(1), 0)
 530:                        myappt.Start = myDateDue
 540:                        myappt.Body = oReader("Description")

@@ -284,7 +284,6 @@ Partial Module Module1
     Public Sub LinkDupes(ByRef oContact As Outlook.ContactItem)
         Dim oDupe As Outlook.ContactItem
         Dim oSafeContact As Object 'this for the new item oSFItem
-        Dim foldername As String
         Dim oNS As Outlook.NameSpace
         Dim lupe As Integer
         Dim ErrorLine As Integer = 10
@@ -294,7 +293,6 @@ Partial Module Module1
             ErrorLine = 30
             ErrorLine = 40
             ErrorLine = 50
-            foldername = ""
             ErrorLine = 60
 
             'Loop through all duplicate contacts found earlier and attach each one
@@ -433,7 +431,6 @@ Partial Module Module1
         Dim strSQLQuery As String
         Dim oconnection As System.Data.OleDb.OleDbConnection
         Dim ocommand As System.Data.OleDb.OleDbCommand
-        Dim iReturnCount As Integer
         Dim ErrorLine As Integer = 10
         Try
             ErrorLine = 20
@@ -455,8 +452,7 @@ Partial Module Module1
             ErrorLine = 100
             ocommand = New System.Data.OleDb.OleDbCommand("Update  " & TableName & " set " & FieldName & " = " & ValueToSet, oconnection)
             ErrorLine = 110
-            ' The number of affected rows is kept in iReturnCount but not used to decide anything.
-            iReturnCount = ocommand.ExecuteNonQuery()
+            ocommand.ExecuteNonQuery()
             ErrorLine = 120
             oconnection.Close()
             ErrorLine = 130

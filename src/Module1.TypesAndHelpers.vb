@@ -97,9 +97,7 @@ Partial Module Module1
             ' the same order as the two ? marks. Appending "" turns Nothing into an empty string.
             CloneCmd.Parameters.AddWithValue("NewName", NewName & "")
             CloneCmd.Parameters.AddWithValue("CurrentName", CurrentName & "")
-            ' Holds the number of rows copied. Zero means no profile had CurrentName.
-            Dim RowsRtd As Integer
-130:        RowsRtd = CloneCmd.ExecuteNonQuery()
+130:        CloneCmd.ExecuteNonQuery()
 140:        conn.Close()
 150:
         Catch ex As Exception
@@ -116,11 +114,7 @@ Partial Module Module1
     Public Function IsFormOpen(ByVal FormName As String) As Boolean
         Try
             WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
-            Dim CurrentIndex As Boolean
-            Dim FoundIt As Boolean
             Dim frm As Form
-            CurrentIndex = False
-            FoundIt = False
             IsFormOpen = False
             For Each frm In Application.OpenForms
                 If frm.Name = FormName Then
@@ -293,9 +287,7 @@ Partial Module Module1
     Public Function GetFolderCount(ByVal MAPIFolder As Outlook.MAPIFolder) As Integer
         Try
             WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
-            Dim FolderCnt As Integer
-            FolderCnt = MAPIFolder.Folders.Count
-            Return FolderCnt
+            Return MAPIFolder.Folders.Count
         Catch ex As Exception
             WriteLogFile("Could not get the folder count, returning 0 ", True)
             Err.Clear()

@@ -91,7 +91,6 @@ Public Class frmDupeContacts
     End Function
 
     Public Sub GetDupes()
-        Dim lst As String
         Dim i As Integer
         Dim j As Integer
         'do some looking in the folders and files
@@ -118,7 +117,7 @@ Public Class frmDupeContacts
                 If Not TypeOf oItems.Item(j) Is Outlook.ContactItem Then Continue For
                 ' Only Email1Address is looked up, so two contacts sharing Email1Address are
                 ' listed twice, once from each side.
-                lst = DupContact(oItems.Item(j).Email1Address, oItems.Item(j).entryid.ToString, oItems.Item(j).fullname.ToString, oItems.Item(j).parent.name.ToString)
+                DupContact(oItems.Item(j).Email1Address, oItems.Item(j).entryid.ToString, oItems.Item(j).fullname.ToString, oItems.Item(j).parent.name.ToString)
                 StatusBar.Text = "Processing item #: " & counter.ToString & " in Folder=" & oItems.Item(j).parent.name.ToString & ", item: " & oItems.Item(j).fullname.ToString
                 If QuitLoop = True Then Exit For
             Next
