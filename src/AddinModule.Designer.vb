@@ -19,7 +19,7 @@ Partial Class AddinModule
         '
         'tmrCheckForDueActs
         '
-        Me.tmrCheckForDueActs.Interval = 600000
+        Me.tmrCheckForDueActs.Interval = CheckforDueAcctInterval
         '
         'TmrProcessEmail
         '

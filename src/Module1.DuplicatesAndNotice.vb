@@ -240,10 +240,9 @@ Partial Module Module1
 
                 folname = parentFolder.Name & " --> " & folname
                 ErrorLine = 190
-                ' OlObjectClass value 1 is olNamespace. The walk stops when the next parent is the
-                ' namespace, so the path begins at the store's top folder, for example "Top -->
-                ' Contacts --> Leads".
-                If parentFolder.Parent.Class = 1 Then Exit While
+                ' The walk stops when the next parent is the namespace, so the path begins at the
+                ' store's top folder, for example "Top --> Contacts --> Leads".
+                If parentFolder.Parent.Class = Outlook.OlObjectClass.olNamespace Then Exit While
                 ErrorLine = 200
                 parentFolder = parentFolder.Parent
             End While

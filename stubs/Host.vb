@@ -90,10 +90,10 @@ Namespace OutlookHost
             ShownIDs = now
             List.Items.Clear()
             For Each item As Object In items
-                Dim who As String = If(item.Class = 43, item.SenderName, If(item.Class = 40, item.FullName, ""))
+                Dim who As String = If(item.Class = Microsoft.Office.Interop.Outlook.OlObjectClass.olMail, item.SenderName, If(item.Class = Microsoft.Office.Interop.Outlook.OlObjectClass.olContact, item.FullName, ""))
                 Dim row = List.Items.Add(CStr(item.Subject))
                 row.SubItems.Add(who)
-                row.SubItems.Add(If(item.Class = 43, CStr(item.ReceivedTime), ""))
+                row.SubItems.Add(If(item.Class = Microsoft.Office.Interop.Outlook.OlObjectClass.olMail, CStr(item.ReceivedTime), ""))
                 row.Tag = item
             Next
             ' The explorer's selection follows the list, as in Outlook.

@@ -55,7 +55,7 @@ Public Class StartTests
                                                Try
                                                    Do
                                                        Dim context = site.GetContext()
-                                                       context.Response.StatusCode = 302
+                                                       context.Response.StatusCode = Net.HttpStatusCode.Found
                                                        context.Response.RedirectLocation = "http://127.0.0.1:" & port & "/thanks"
                                                        context.Response.Close()
                                                    Loop
