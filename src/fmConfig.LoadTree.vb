@@ -35,17 +35,17 @@ Partial Public Class fmConfig
         Dim XLoc As Integer
         ' True once the saved contact folder EntryID is found in lbContactEntryIDs. If it stays
         ' False, the contact selection is cleared and the profile is unchecked.
-        Dim blnLev2 As Boolean
-        ' Same as blnLev2 for the saved email folder and lbeMailEntryIds.
-        Dim blnLev3 As Boolean
+        Dim blnContactFound As Boolean
+        ' Same as blnContactFound for the saved email folder and lbeMailEntryIds.
+        Dim blnEmailFound As Boolean
         ' Top-level folders of the MAPI namespace, one per store. The email pass fetches this
         ' again instead of reusing the contact pass's value.
         Dim pflev As Outlook.Folders
         Dim olNameSpace As Outlook.NameSpace
 
-        ' Despite the name, this flag means the current store's name contains "PUBLIC FOLDER".
+        ' True while the current store's name contains "PUBLIC FOLDER".
         ' Both trees then accept every child regardless of message class.
-        Dim ContactFolder As Boolean
+        Dim PublicFolder As Boolean
         ' Used only at store level in the contact tree, where the valid flag decides inclusion.
         ' Other levels test FolderAttributes(...).EntryID against "X" instead.
         Dim FolderAttr As FolderAtts
@@ -63,7 +63,7 @@ Partial Public Class fmConfig
 50:             PF_CntrPos_1 = 0
 60:             PF1_CntrPos_1 = 0
 70:             PF2_CntrPos_1 = 0
-80:             blnLev2 = False
+80:             blnContactFound = False
 90:             For XLoc = 0 To lbContactEntryIDs.Items.Count - 1
 100:                If lbContactNames.Items(XLoc).ToString.Substring(0, 1) = "0" Then
 110:                    PF_CntrPos_1 += 1
@@ -82,7 +82,7 @@ Partial Public Class fmConfig
 
 170:                If Not System.DBNull.Value.Equals(FieldMappingsBindingSource1.Current.row.item("ContactfolderEntryID")) Then
 180:                    If lbContactEntryIDs.Items(XLoc) = FieldMappingsBindingSource1.Current.row.item("ContactfolderEntryID") Then
-190:                        blnLev2 = True
+190:                        blnContactFound = True
 
 200:                        Select Case lbContactNames.Items(XLoc).ToString.Substring(0, 1)
 
@@ -105,12 +105,12 @@ Partial Public Class fmConfig
 270:                    End If
 280:                End If
 290:            Next
-300:            If blnLev2 = False Then TreeFolderList.SelectedNode = Nothing
+300:            If blnContactFound = False Then TreeFolderList.SelectedNode = Nothing
 
 310:            PF_CntrPos_1 = 0
 320:            PF1_CntrPos_1 = 0
 330:            PF2_CntrPos_1 = 0
-340:            blnLev3 = False
+340:            blnEmailFound = False
 350:            For XLoc = 0 To lbeMailEntryIds.Items.Count - 1
 
 360:                If lbeMailNames.Items(XLoc).ToString.Substring(0, 1) = "0" Then
@@ -129,7 +129,7 @@ Partial Public Class fmConfig
 430:                If Not System.DBNull.Value.Equals(FieldMappingsBindingSource1.Current.row.item("eMailfolderEntryID")) Then
 
 440:                    If lbeMailEntryIds.Items(XLoc) = FieldMappingsBindingSource1.Current.row.item("eMailfolderEntryID") Then
-450:                        blnLev3 = True
+450:                        blnEmailFound = True
 
 460:                        Select Case lbeMailNames.Items(XLoc).ToString.Substring(0, 1)
 
@@ -148,16 +148,16 @@ Partial Public Class fmConfig
 550:            Next
 
 
-560:            If blnLev3 = False Then TreeeMailFolderList.SelectedNode = Nothing
-570:            If blnLev2 = False And blnLev3 = False Then
+560:            If blnEmailFound = False Then TreeeMailFolderList.SelectedNode = Nothing
+570:            If blnContactFound = False And blnEmailFound = False Then
 580:                lblFolderMsg.Text = "Contact and Email Folders need to be selected to save this profile.  Profile will not be active until folders are selected."
 590:                tabFolders.Select()
 600:                ckEnabledProfile.Checked = False
-610:            ElseIf blnLev2 = False Then
+610:            ElseIf blnContactFound = False Then
 620:                lblFolderMsg.Text = "Contact Folders need to be selected to save this profile.  Profile will not be active until the folder is selected."
 630:                tabFolders.Select()
 640:                ckEnabledProfile.Checked = False
-650:            ElseIf blnLev3 = False Then
+650:            ElseIf blnEmailFound = False Then
 660:                lblFolderMsg.Text = "Email Folders need to be selected to save this profile.  Profile will not be active until the folder is selected."
 670:                tabFolders.Select()
 680:                ckEnabledProfile.Checked = False
@@ -166,7 +166,7 @@ Partial Public Class fmConfig
 695:            If Not ckEnabledProfile.Checked Then ckEnabledProfile.DataBindings("Checked").WriteValue()
 700:        Else
 
-730:            ContactFolder = False
+730:            PublicFolder = False
 
 
 760:            olNameSpace = gOutlook.GetNamespace("MAPI")
@@ -192,9 +192,9 @@ Partial Public Class fmConfig
 910:                    FolderAttr = FolderAttributes(myFolder)
 
 920:                    If InStr(UCase(FolderAttr.Name), "PUBLIC FOLDER") <> 0 Then
-930:                        ContactFolder = True
+930:                        PublicFolder = True
 940:                    Else
-950:                        ContactFolder = False
+950:                        PublicFolder = False
 960:                    End If
 
 970:                    If FolderAttr.valid = True Then
@@ -219,7 +219,7 @@ Partial Public Class fmConfig
 1120:                           cfolder = FolderAttributes(myFolder.Folders.Item(lev2)).EntryID
 
 1130:                           If cfolder <> "X" Then
-1140:                               If InStr(UCase(myFolder.Folders.Item(lev2).DefaultMessageClass), "IPM.CONTACT") <> 0 Or ContactFolder Then
+1140:                               If InStr(UCase(myFolder.Folders.Item(lev2).DefaultMessageClass), "IPM.CONTACT") <> 0 Or PublicFolder Then
 1150:                                   chNode1 = New System.Windows.Forms.TreeNode(myFolder.Folders.Item(lev2).Name)
 1160:                                   rootCntr = TreeFolderList.Nodes.Count
 1170:                                   chNode1.Tag = myFolder.Folders.Item(lev2).EntryID & "#" & myFolder.Folders.Item(lev2).StoreID
@@ -260,7 +260,7 @@ Partial Public Class fmConfig
 1460:                                           cfolder = FolderAttributes(myFolder.Folders.Item(lev2).Folders.Item(lev3)).EntryID
 
 1470:                                           If cfolder <> "X" Then
-1480:                                               If InStr(UCase(myFolder.Folders.Item(lev2).Folders.Item(lev3).DefaultMessageClass), "IPM.CONTACT") <> 0 Or ContactFolder Then
+1480:                                               If InStr(UCase(myFolder.Folders.Item(lev2).Folders.Item(lev3).DefaultMessageClass), "IPM.CONTACT") <> 0 Or PublicFolder Then
 
 1490:                                                   chNode2 = New System.Windows.Forms.TreeNode(myFolder.Folders.Item(lev2).Folders.Item(lev3).Name)
 1500:                                                   chNode2.Tag = myFolder.Folders.Item(lev2).Folders.Item(lev3).EntryID & "#" & myFolder.Folders.Item(lev2).Folders.Item(lev3).StoreID
@@ -334,9 +334,9 @@ Partial Public Class fmConfig
 2030:                   PF = pflev.Item(lev1)
 
 2040:                   If InStr(UCase(PF.Name), "PUBLIC FOLDER") <> 0 Then
-2050:                       ContactFolder = True
+2050:                       PublicFolder = True
 2060:                   Else
-2070:                       ContactFolder = False
+2070:                       PublicFolder = False
 2080:                   End If
 
 2090:                   cfolder = FolderAttributes(PF).EntryID
@@ -362,7 +362,7 @@ Partial Public Class fmConfig
 
 2250:                           If cfolder <> "X" Then
 
-2260:                               If (InStr(UCase(PF.Folders.Item(lev2).DefaultMessageClass), "IPM.NOTE") <> 0 Or ContactFolder) And InStr(UCase(PF.Folders.Item(lev2).Name), "DELETED") = 0 Then
+2260:                               If (InStr(UCase(PF.Folders.Item(lev2).DefaultMessageClass), "IPM.NOTE") <> 0 Or PublicFolder) And InStr(UCase(PF.Folders.Item(lev2).Name), "DELETED") = 0 Then
 2270:                                   chNodePF2 = New System.Windows.Forms.TreeNode(PF.Folders.Item(lev2).Name)
 2280:                                   chNodePF2.Tag = PF.Folders.Item(lev2).EntryID & "#" & PF.Folders.Item(lev2).StoreID
 2290:                                   rootCntr = TreeeMailFolderList.Nodes.Count
@@ -403,7 +403,7 @@ Partial Public Class fmConfig
 
 2580:                                           cfolder = FolderAttributes(PF.Folders.Item(lev2).Folders.Item(lev3)).EntryID
 2590:                                           If cfolder <> "X" Then
-2600:                                               If (InStr(UCase(PF.Folders.Item(lev2).Folders.Item(lev3).DefaultMessageClass), "IPM.NOTE") <> 0 Or ContactFolder) And InStr(UCase(PF.Folders.Item(lev2).Folders.Item(lev3).Name), "DELETED") = 0 Then
+2600:                                               If (InStr(UCase(PF.Folders.Item(lev2).Folders.Item(lev3).DefaultMessageClass), "IPM.NOTE") <> 0 Or PublicFolder) And InStr(UCase(PF.Folders.Item(lev2).Folders.Item(lev3).Name), "DELETED") = 0 Then
 
 2610:                                                   chNodePF3 = New System.Windows.Forms.TreeNode(PF.Folders.Item(lev2).Folders.Item(lev3).Name)
 2620:                                                   TreeeMailFolderList.Nodes(rootCntr - 1).Nodes(lev2Cntr - 1).Nodes.Add(chNodePF3)
