@@ -427,7 +427,7 @@ Partial Module Module1
     ''' own quotes. For example, ("Leads", "Status", "0") runs "Update  Leads set Status = 0".
     ''' </summary>
     Public Sub SetDefaultValueToNewCol(ByVal TableName As String, ByVal FieldName As String, ByVal ValueToSet As String)
-        Dim strSQLQuery As String
+        Dim strConnString As String
         Dim oconnection As System.Data.OleDb.OleDbConnection
         Dim ocommand As System.Data.OleDb.OleDbCommand
         Dim ErrorLine As Integer = 10
@@ -440,10 +440,10 @@ Partial Module Module1
             ErrorLine = 60
             ErrorLine = 70
 
-            strSQLQuery = My.MySettings.Default.WebMailToContactConnectionString
+            strConnString = My.MySettings.Default.WebMailToContactConnectionString
 
             ErrorLine = 80
-            oconnection = New System.Data.OleDb.OleDbConnection(strSQLQuery)
+            oconnection = New System.Data.OleDb.OleDbConnection(strConnString)
 
             ErrorLine = 90
             oconnection.Open()

@@ -328,18 +328,18 @@ Partial Module Module1
     ''' </summary>
     Private Sub RDO_Session_OnNewMail(ByVal EntryID As String) Handles RDO_Session.OnNewMail
         Dim objItem As Outlook.MailItem
-        Dim TheForm As AddinModule
+        Dim TheAddin As AddinModule
         Dim objNamespace As Outlook._NameSpace
 
         Try
 20:         WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name & _
                          ", EM: " & EntryID.ToString, True)
-            TheForm = CType(AddinModule.CurrentInstance, AddinModule)
+            TheAddin = CType(AddinModule.CurrentInstance, AddinModule)
 
 110:
             ' No store ID is passed to GetItemFromID, so the item is looked up by EntryID alone.
             objNamespace = gOutlook.GetNamespace("MAPI")
-30:         TheForm.tmrCheckForDueActs.Enabled = False
+30:         TheAddin.tmrCheckForDueActs.Enabled = False
 140:
 
 150:        objItem = TryCast(objNamespace.GetItemFromID(EntryID.ToString, System.Type.Missing), Outlook.MailItem)
@@ -356,7 +356,7 @@ Partial Module Module1
 210:                RegistrationCode = GetEmailAttrib("WebMail To Contact Registration code::", "EOL", "", False, True)
 
 220:                If ValidateRegistration(Trim(FName), "", "", Trim(eMail), RegistrationCode, True) Then
-230:                    TheForm.WriteStatus("****** Software is now Registered")
+230:                    TheAddin.WriteStatus("****** Software is now Registered")
 240:                    SWExpired = False
 250:
                     Else
@@ -372,7 +372,7 @@ Partial Module Module1
                         '' process the email( let it flow thru )
 310:                    Try
 320:                        AddRemoveFromQueue(objItem.EntryID.ToString, objItem.Parent.StoreId.ToString, True)
-330:                        TheForm.TmrProcessEmail.Enabled = True
+330:                        TheAddin.TmrProcessEmail.Enabled = True
 340:
                         Finally
 350:                        System.Runtime.InteropServices.Marshal.ReleaseComObject(objItem)
@@ -390,7 +390,7 @@ Partial Module Module1
                          & ", Message: " & ex.ToString & ",  ERL: " & Err.Erl, True)
 510:
         Finally
-480:        If TheForm IsNot Nothing Then TheForm.tmrCheckForDueActs.Enabled = True
+480:        If TheAddin IsNot Nothing Then TheAddin.tmrCheckForDueActs.Enabled = True
         End Try
     End Sub
 End Module
