@@ -367,7 +367,7 @@ Partial Public Class fmConfig
     ''' Reloads the activities when their tab is chosen. The tab page's Enter would do it on every
     ''' focus change inside the page under Mono, and each reload selects the first row again.
     ''' </summary>
-    Private Sub TabWorkFlow_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         If TabControl1.SelectedTab Is TabWorkFlow Then LoadActivities(ProfileNameTextBox.Text)
     End Sub
 

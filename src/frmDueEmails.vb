@@ -2,7 +2,7 @@ Public Class frmDueEmails
 
 
     Friend ClickingSendCancel As Boolean = False
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Snooze_Button.Click
+    Private Sub Snooze_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Snooze_Button.Click
 
         Try
             WriteLogFile("Entering: " & Reflection.MethodBase.GetCurrentMethod().Name, True)
