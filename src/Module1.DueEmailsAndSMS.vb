@@ -161,7 +161,7 @@ Partial Module Module1
     ''' </summary>
     Sub SendSMS(ByVal oSafeContact As Object, ByVal oMailItem As Object, ByVal ProfileName As String, ByVal Dupe As Boolean)
         Dim omi As Outlook.MailItem
-        Dim cdo As Object
+        Dim oSafeMail As Object
 
 10:     Try
 20:         WriteLogFile("Entering: " & System.Reflection.MethodBase.GetCurrentMethod().Name, True)
@@ -169,18 +169,18 @@ Partial Module Module1
 40:
 50:         If SMSSend Then
 60:             omi = CType(gOutlook.CreateItem(Outlook.OlItemType.olMailItem), Outlook.MailItem)
-70:             cdo = CreateObject("WM2CRedLib.WM2CSafeMailItem")
-80:             cdo.item = omi
-90:             cdo.To = SMSEMAddress
-100:            cdo.Subject = "New Lead from: " & ProfileName
-110:            cdo.Body = IIf(Dupe, "This lead is a possible Duplicate lead based upon the email address - " & _
+70:             oSafeMail = CreateObject("WM2CRedLib.WM2CSafeMailItem")
+80:             oSafeMail.item = omi
+90:             oSafeMail.To = SMSEMAddress
+100:            oSafeMail.Subject = "New Lead from: " & ProfileName
+110:            oSafeMail.Body = IIf(Dupe, "This lead is a possible Duplicate lead based upon the email address - " & _
                                "check the added contacts to see linked contacts that matched email addresses" & vbCrLf & vbCrLf, "") & "Lead information follows:" & vbCrLf & vbCrLf & _
                            vbTab & "Name: " & oSafeContact.FullName & vbCrLf & vbCrLf & _
                            vbTab & "Address: " & IIf(oSafeContact.businessaddress <> "", oSafeContact.businessaddress, IIf(oSafeContact.homeAddress <> "", oSafeContact.HomeAddress, IIf(oSafeContact.OtherAddress <> "", oSafeContact.OtherAddress, ""))) & vbCrLf & vbCrLf & _
                            vbTab & "Email: " & oSafeContact.Email1Address
-120:            cdo.send()
+120:            oSafeMail.send()
 130:            Runtime.InteropServices.Marshal.ReleaseComObject(omi)
-140:            Runtime.InteropServices.Marshal.ReleaseComObject(cdo)
+140:            Runtime.InteropServices.Marshal.ReleaseComObject(oSafeMail)
 150:            GC.Collect()
 
 160:        End If

@@ -230,12 +230,12 @@ Partial Public Class fmConfig
 20:         If olVer = "12" Then
 21:
 22:
-                Dim oContacts As Outlook.NameSpace
+                Dim oNS As Outlook.NameSpace
                 Dim Item As Object
 
-                oContacts = gOutlook.GetNamespace("MAPI")
+                oNS = gOutlook.GetNamespace("MAPI")
 
-23:             For Each Item In CObj(oContacts).categories
+23:             For Each Item In CObj(oNS).categories
 
 24:                 If catList = "Unknown" Then
 25:                     catList = Item.name
